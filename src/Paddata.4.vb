@@ -1,0 +1,394 @@
+Imports System.IO
+Imports System.Xml
+
+Partial Public Class Paddata
+    Inherits System.Windows.Forms.Form
+
+    Private r As System.Windows.Forms.TextBox
+    Private t As System.Windows.Forms.TextBox
+
+    ''' <summary>
+    ''' Checks whether the editor tag names the publisher's own tool. The only visible result is
+    ''' haltCheckBox: it is checked only when the user answers No.
+    ''' </summary>
+    Public Sub testmaker()
+        Dim ter As Boolean
+        Dim ans As Object = New XmlTextReader(padtitle.Text.ToString)
+        With ans
+            .WhitespaceHandling = WhitespaceHandling.None
+            ' With no resolver, the reader does not fetch external DTDs or entities named in the
+            ' loaded file.
+            .XmlResolver = Nothing
+            ' Whitespace nodes are skipped, so these two reads move past the first two real nodes,
+            ' normally the declaration and the root start tag.
+            .Read()
+            .Read()
+        End With
+
+        Do While Not ans.EOF
+            ans.Read()
+            If Not ans.IsStartElement Then
+                Exit Do
+            End If
+            ans.Read()
+            ' The Boolean result is thrown away. If the tag is missing, the reader ends at EOF and
+            ' ReadInnerXml returns an empty string, so the marker test fails and the prompt is
+            ' shown.
+            ans.ReadToFollowing("MAIN_Pad_EDITOR").ToString()
+            Dim trace = ans.ReadInnerXml()
+            ' This is a case-sensitive substring match on the whole inner XML of the editor
+            ' element.
+            Dim madehere As Boolean = trace.ToString.Contains("Ixravo")
+            If madehere.ToString = True Then
+                ter = True
+            End If
+            ' On a mismatch the method returns after one prompt. A Yes answer leaves haltCheckBox
+            ' as it was.
+            If ter = False Then
+                Err.Clear()
+                Dim Msg, Style, Title, Response1
+                Msg = "This xml file wasn't created by Ixravo Software" & vbCr & " and may not load properly if you choose to continue." & vbCr & "Would you like to continue to try to load this xml file?"
+                Title = "Continue loading xml file?"    ' Define title.
+                Style = vbYesNo ' Define buttons.
+                ' Display message.
+                Response1 = MsgBox(Msg, Style, Title)
+                If Response1 = vbNo Then    ' User chose No.
+                    haltCheckBox.CheckState = CheckState.Checked
+                End If
+                Exit Sub
+            End If
+        Loop
+
+        ans.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Every fill method follows this pattern. It opens its own reader on the path in padtitle, so
+    ''' the file is parsed again for each field.
+    ''' </summary>
+    Public Sub fillcompanynme()
+        Dim pos As Object
+        Dim gide As Object = New XmlTextReader(padtitle.Text.ToString)
+        With gide
+            .WhitespaceHandling = WhitespaceHandling.None
+            .XmlResolver = Nothing
+            .Read()
+            .Read()
+        End With
+
+        Do While Not gide.EOF
+            gide.Read()
+            If Not gide.IsStartElement Then
+                Exit Sub
+            End If
+            gide.Read()
+            gide.ReadToFollowing("Company_Name").ToString()
+            ' A self-closing tag such as <Company_Name/> ends the method and leaves the box
+            ' unchanged.
+            If gide.IsEmptyElement Then Exit Sub
+            pos = gide.ReadInnerXml()
+            ' The box is overwritten only by a value that is non-empty and not the literal "True".
+            ' A missing tag gives "", so earlier text stays.
+            If Not pos.ToString() = "" And Not pos.ToString = "True".ToString Then
+                companee.Text = pos.ToString()
+            End If
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' The XML fields are filled first. The affiliate part below reads the same file again as plain
+    ''' text lines.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Call fillcompanynme()
+        Call filladresone()
+        Call filladresstwo()
+        Call fillcity()
+        Call fillstatprov()
+        Call fillzipcode()
+        Call fillcountry()
+        Call fillcompwebsite()
+
+        Call fillauthfrstname()
+        Call fillauthlastname()
+        Call fillauthemail()
+        Call fillcontctfrstname()
+        Call fillcntctlstname()
+        Call fillcontctemail()
+        Call fillsalesemail()
+        Call fillsaportemail()
+        Call fillgenralemail()
+        Call fillfaxphne()
+        Call fillgenralphone()
+        Call fillsalesfone()
+        Call fillsupportphone()
+
+        Call fillprgrmname()
+        Call fillprgramvrsn()
+        Call fillthemonth()
+        Call filltheday()
+        Call filltheyear()
+        Call filllanguage()
+        Call fillusdollrs()
+        Call fillothrcrrncy()
+        Call fillothrcost()
+        Call fillprogtype()
+        Call fillrlsstatus()
+        Call fillinstllaport()
+        Call filloperatngsys()
+        Call filllanguage()
+        Call fillrcntchnges()
+
+        Call fillcatclass()
+        Call fillprsysreqmnts()
+        Call fillbytessize()
+        Call fillKbytssize()
+        Call fillmegabytsiz()
+        Call fillradio()
+        Call fillexpirecnt()
+        Call fillexpbasdon()
+        Call fillothrexpire()
+
+        Call fillkywrds()
+        Call fillfortyfvchr()
+        Call filleightychr()
+        Call filltwofftychr()
+        Call fillfrfiftychr()
+        Call filltwothochr()
+        Call fillprgminfopage()
+        Call fillprgmordrpage()
+        Call fillscrnshot()
+        Call filliconurl()
+
+        Call fillprmrydwnld()
+        Call fillscndrydwn()
+        Call filladtnldwn()
+        Call fillfrthdwnld()
+
+        Call filldistperm()
+        Call fillaffchckbox()
+        Call fillpadxml()
+        Call filleula()
+
+        Dim idea As Integer
+        Dim fone As Integer
+        Dim strname As String
+        Dim newtext As String
+        Dim gun As Integer
+        Dim grab As String
+        Dim myreader As StreamReader = New StreamReader(padtitle.Text.ToString())
+        Dim mysline As String = ""
+        Dim others As String
+        Dim allrate As Integer
+        Dim kyword As String
+        Dim rightex As Integer
+        Dim stickin As String
+
+        ' The affiliate fields are read only when afillitCheckBox is checked.
+        If afillitCheckBox.CheckState = CheckState.Unchecked Then Exit Sub
+        grab = ""
+        allrate = 0
+        rightex = 0
+        idea = 0
+        others = ""
+        kyword = ""
+        grab = "Page>"
+        gun = 0
+        ' Scans for the first line whose last five characters are "Page>", reading at most 296
+        ' lines.
+        Do Until Microsoft.VisualBasic.Right(mysline, 5).ToString = grab.ToString Or gun = 296
+            mysline = myreader.ReadLine()
+            gun = gun + 1
+            ' Reaching 296 lines jumps to finised, which skips every affiliate fill below.
+            If gun >= 296 Then GoTo finised
+        Loop
+        ' Example: for a 40-character line, rightex is 26, so newtext is the line without its
+        ' first 14 characters.
+        allrate = Len(mysline.ToString())
+        rightex = allrate - 14
+        newtext = Microsoft.VisualBasic.Right(mysline.ToString, rightex)
+        ' Finds the first "_" at or after character 12 of newtext, for example at position 15.
+        ' strname is then the first 15 characters, including that underscore.
+        fone = InStr(12, newtext, "_")
+        strname = Microsoft.VisualBasic.Left(newtext.ToString, fone)
+        ' This is the first underscore anywhere in strname, which may come before position 12. If
+        ' it is at 6, stickin is the first 5 characters. With no underscore at all, gun is -1 and
+        ' Left throws.
+        gun = InStr(1, strname, "_") - 1
+        stickin = Microsoft.VisualBasic.Left(strname.ToString, gun)
+        theaffbox.Text = stickin.ToString
+
+        ' These run only after a matching line was found.
+        Call pickaffcategory()
+        Call fillaffordpage()
+        Call fillvendrid()
+        Call fillproductrid()
+        Call fillcomrate()
+finised:
+    End Sub
+
+    ''' <summary>
+    ''' Sets the expiry radio buttons from Has_Expire_Info.
+    ''' </summary>
+    Public Sub fillradio()
+        Dim pos As Object
+        Dim gide As Object = New XmlTextReader(padtitle.Text.ToString)
+        With gide
+            .WhitespaceHandling = WhitespaceHandling.None
+            .XmlResolver = Nothing
+            .Read()
+            .Read()
+        End With
+
+        Do While Not gide.EOF
+            gide.Read()
+            If Not gide.IsStartElement Then
+                Exit Sub
+            End If
+            gide.Read()
+            gide.ReadToFollowing("Has_Expire_Info").ToString()
+            If gide.IsEmptyElement Then Exit Sub
+            pos = gide.ReadInnerXml()
+            ' Only the exact, case-sensitive values "Y" and "N" select a button. Any other value
+            ' leaves both buttons as they were.
+            If Not pos.ToString() = "" And pos.ToString = "Y".ToString Then
+                yup.Checked = True
+            End If
+            If Not pos.ToString() = "" And pos.ToString = "N".ToString Then
+                nope.Checked = True
+            End If
+        Loop
+
+    End Sub
+
+    Public Sub fillexpbasdon()
+        Dim pos As Object
+        Dim gide As Object = New XmlTextReader(padtitle.Text.ToString)
+        With gide
+            .WhitespaceHandling = WhitespaceHandling.None
+            .XmlResolver = Nothing
+            .Read()
+            .Read()
+        End With
+
+        Do While Not gide.EOF
+            gide.Read()
+            If Not gide.IsStartElement Then
+                Exit Sub
+            End If
+            gide.Read()
+            gide.ReadToFollowing("Expire_Based_On").ToString()
+            If gide.IsEmptyElement Then Exit Sub
+            pos = gide.ReadInnerXml()
+            If Not pos.ToString() = "" And Not pos.ToString = "True".ToString Then
+                expireswth.Text = pos.ToString()
+            End If
+        Loop
+
+    End Sub
+
+    Public Sub filleula()
+        Dim pos As Object
+        Dim gide As Object = New XmlTextReader(padtitle.Text.ToString)
+        With gide
+            .WhitespaceHandling = WhitespaceHandling.None
+            .XmlResolver = Nothing
+            .Read()
+            .Read()
+        End With
+
+        Do While Not gide.EOF
+            gide.Read()
+            If Not gide.IsStartElement Then
+                Exit Sub
+            End If
+            gide.Read()
+            gide.ReadToFollowing("EULA").ToString()
+            If gide.IsEmptyElement Then Exit Sub
+            pos = gide.ReadInnerXml()
+            If Not pos.ToString() = "" And Not pos.ToString = "True".ToString Then
+                eulaagree.Text = pos.ToString()
+            End If
+        Loop
+
+    End Sub
+
+    Public Sub filldistperm()
+        Dim pos As Object
+        Dim gide As Object = New XmlTextReader(padtitle.Text.ToString)
+        With gide
+            .WhitespaceHandling = WhitespaceHandling.None
+            .XmlResolver = Nothing
+            .Read()
+            .Read()
+        End With
+
+        Do While Not gide.EOF
+            gide.Read()
+            If Not gide.IsStartElement Then
+                Exit Sub
+            End If
+            gide.Read()
+            gide.ReadToFollowing("Distribution_Permissions").ToString()
+            If gide.IsEmptyElement Then Exit Sub
+            pos = gide.ReadInnerXml()
+            If Not pos.ToString() = "" And Not pos.ToString = "True".ToString Then
+                distperm.Text = pos.ToString()
+            End If
+        Loop
+
+    End Sub
+
+    Public Sub filladtnldwn()
+        Dim pos As Object
+        Dim gide As Object = New XmlTextReader(padtitle.Text.ToString)
+        With gide
+            .WhitespaceHandling = WhitespaceHandling.None
+            .XmlResolver = Nothing
+            .Read()
+            .Read()
+        End With
+
+        Do While Not gide.EOF
+            gide.Read()
+            If Not gide.IsStartElement Then
+                Exit Sub
+            End If
+            gide.Read()
+            gide.ReadToFollowing("Additional_Download_URL_1").ToString()
+            If gide.IsEmptyElement Then Exit Sub
+            pos = gide.ReadInnerXml()
+            If Not pos.ToString() = "" And Not pos.ToString = "True".ToString Then
+                additionalone.Text = pos.ToString()
+            End If
+        Loop
+
+    End Sub
+
+    Public Sub fillscndrydwn()
+        Dim pos As Object
+        Dim gide As Object = New XmlTextReader(padtitle.Text.ToString)
+        With gide
+            .WhitespaceHandling = WhitespaceHandling.None
+            .XmlResolver = Nothing
+            .Read()
+            .Read()
+        End With
+
+        Do While Not gide.EOF
+            gide.Read()
+            If Not gide.IsStartElement Then
+                Exit Sub
+            End If
+            gide.Read()
+            gide.ReadToFollowing("Secondary_Download_URL").ToString()
+            If gide.IsEmptyElement Then Exit Sub
+            pos = gide.ReadInnerXml()
+            If Not pos.ToString() = "" And Not pos.ToString = "True".ToString Then
+                secondarydown.Text = pos.ToString()
+            End If
+        Loop
+
+    End Sub
+
+End Class

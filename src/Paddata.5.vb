@@ -1,0 +1,339 @@
+Imports System.Xml
+
+Partial Public Class Paddata
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Each later matching element overwrites the box, so the last non-empty match in the file
+    ''' wins; a value of exactly "True" is never copied.
+    ''' </summary>
+    Public Sub fillproductrid()
+        ' Declared as Object, so every reader call below is late bound and resolved at run time.
+        Dim XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
+        ' With no resolver, external DTDs and entities named in the file are not fetched.
+        XmlTxtRdr.XmlResolver = Nothing
+
+        'Don't create nodes for whitespace
+        XmlTxtRdr.WhitespaceHandling = System.Xml.WhitespaceHandling.None
+        ' These two reads step past the first nodes, typically the XML declaration and the root
+        ' start tag.
+        XmlTxtRdr.Read()
+        XmlTxtRdr.Read()
+
+        'Get personid since to get output from each product node, otherwise finds next value at same level
+        Dim prdschr As String = "Affiliates".ToString & "_" & theaffbox.Text.ToString & "_Product_" & "ID".ToString
+
+        ' With theaffbox "Foo" the searched name is "Affiliates_Foo_Product_ID"; element names are
+        ' case-sensitive.
+        While Not XmlTxtRdr.EOF
+            XmlTxtRdr.Read()
+
+            ' IsStartElement skips to content first; any node that is not a start element ends the
+            ' scan.
+            If Not XmlTxtRdr.IsStartElement Then
+                Exit While
+            End If
+
+            'Search for start element/node named prdschr 
+            XmlTxtRdr.Read()
+            ' ReadToFollowing searches forward through the whole rest of the document, not only
+            ' children; its Boolean result is discarded.
+            XmlTxtRdr.ReadToFollowing(prdschr).ToString()
+
+            'Just in case has no data
+            If XmlTxtRdr.IsEmptyElement Then
+                ' A self-closing element such as <Name/> ends the routine without touching the
+                ' box.
+                Exit Sub
+            End If
+
+            'get all or part of document contents and makes it into a string
+            Dim xx1 As Object = XmlTxtRdr.ReadInnerXml
+
+            'check for contents to prodIDbox
+            'use empty string or qoute as datatype string
+            If xx1.ToString <> "" And xx1.ToString <> "True".ToString() Then
+                ' ReadInnerXml returns raw markup, so "A &amp; B" stays escaped and nested tags
+                ' are copied as text.
+                prodIDbox.Text = xx1.ToString
+            End If
+        End While
+    End Sub
+
+    Public Sub fillvendrid()
+        Dim XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
+        XmlTxtRdr.XmlResolver = Nothing
+
+        'Don't create nodes for whitespace
+        XmlTxtRdr.WhitespaceHandling = System.Xml.WhitespaceHandling.None
+        XmlTxtRdr.Read()
+        XmlTxtRdr.Read()
+
+        'Get personid since to get output from each item node, otherwise finds next value at same level
+        Dim prdschr As String = "Affiliates".ToString & "_" & theaffbox.Text.ToString & "_Vendor_" & "ID".ToString
+
+        While Not XmlTxtRdr.EOF
+            XmlTxtRdr.Read()
+
+            If Not XmlTxtRdr.IsStartElement Then
+                Exit While
+            End If
+
+            'Search for start element/node named prdschr 
+            XmlTxtRdr.Read()
+            XmlTxtRdr.ReadToFollowing(prdschr).ToString()
+
+            'Just in case has no data
+            If XmlTxtRdr.IsEmptyElement Then
+                Exit Sub
+            End If
+
+            'single element/node, made into a string
+            Dim xx1 As Object = XmlTxtRdr.ReadElementString(prdschr).ToString
+
+            ' ReadElementString decodes entities, so "A &amp; B" becomes "A & B", and it throws
+            ' XmlException if the element holds child elements.
+            If xx1.ToString <> "" And xx1.ToString <> "True".ToString() Then
+                vendorIDbox.Text = xx1.ToString
+
+            End If
+        End While
+    End Sub
+
+    Public Sub fillaffordpage()
+        Dim XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
+        XmlTxtRdr.XmlResolver = Nothing
+
+        'Don't create nodes for whitespace
+        XmlTxtRdr.WhitespaceHandling = System.Xml.WhitespaceHandling.None
+        XmlTxtRdr.Read()
+        XmlTxtRdr.Read()
+
+        'Get personid since to get output from each item node, otherwise finds next value at same level
+        Dim prdschr As String = "Affiliates".ToString & "_" & theaffbox.Text.ToString & "_Order_" & "Page".ToString
+
+        While Not XmlTxtRdr.EOF
+            XmlTxtRdr.Read()
+
+            If Not XmlTxtRdr.IsStartElement Then
+                Exit While
+            End If
+
+            'Search for start element/node named prdschr 
+            XmlTxtRdr.Read()
+            XmlTxtRdr.ReadToFollowing(prdschr).ToString()
+
+            'Just in case has no data
+            If XmlTxtRdr.IsEmptyElement Then
+                Exit Sub
+            End If
+
+            'single element/node, made into a string
+            Dim xx1 As Object = XmlTxtRdr.ReadElementString(prdschr).ToString
+
+            If xx1.ToString <> "" And xx1.ToString <> "True".ToString() Then
+                afillorderBox.Text = xx1.ToString
+            End If
+        End While
+    End Sub
+
+
+    Public Sub fillcomrate()
+
+        Dim XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
+        XmlTxtRdr.XmlResolver = Nothing
+
+        'Don't create nodes for whitespace
+        XmlTxtRdr.WhitespaceHandling = System.Xml.WhitespaceHandling.None
+        XmlTxtRdr.Read()
+        XmlTxtRdr.Read()
+
+        ' With theaffbox "Foo" this searches "Affiliates_Foo_Maximum_Commission_Rate"; the rate is
+        ' copied as text and not parsed as a number.
+        Dim prdschr As String = "Affiliates".ToString & "_" & theaffbox.Text.ToString & "_Maximum_Commission_" & "Rate".ToString
+
+        While Not XmlTxtRdr.EOF
+            XmlTxtRdr.Read()
+
+            If Not XmlTxtRdr.IsStartElement Then
+                Exit While
+            End If
+
+
+            XmlTxtRdr.Read()
+            XmlTxtRdr.ReadToFollowing(prdschr).ToString()
+
+            'Just in case has no data
+            If XmlTxtRdr.IsEmptyElement Then
+                Exit Sub
+            End If
+
+
+            'get all or part of document contents and makes it into a string
+            Dim xx1 As Object = XmlTxtRdr.ReadInnerXml
+
+            'check for contents to comisnRateBox
+            'use empty string or qoute as datatype string
+            If xx1.ToString <> "" And xx1.ToString <> "True".ToString() Then
+                comisnRateBox.Text = xx1.ToString
+            End If
+        End While
+        XmlTxtRdr.close()
+    End Sub
+    Sub pickaffcategory()
+        Dim i As Integer = 0
+        Dim j As Integer = 0 'byval default
+        ' With an empty list max is -1 and the loop body does not run.
+        Dim max As Integer = AffilcomboBox.Items.Count - 1
+
+
+        For i = j To max
+
+            ' The comparison is exact and case-sensitive; without a match the selection is left as
+            ' it was.
+            If (AffilcomboBox.Items.Item(i).ToString = theaffbox.Text.ToString) Then
+                AffilcomboBox.SelectedItem = theaffbox.Text.ToString
+                Exit Sub
+            End If
+        Next
+
+    End Sub
+    Sub fillaffchckbox()
+        Dim XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
+        XmlTxtRdr.XmlResolver = Nothing
+
+
+        'Don't create nodes for whitespace
+        XmlTxtRdr.WhitespaceHandling = System.Xml.WhitespaceHandling.None
+        XmlTxtRdr.Read()
+        XmlTxtRdr.Read()
+
+        While Not XmlTxtRdr.EOF
+            XmlTxtRdr.Read()
+
+            If Not XmlTxtRdr.IsStartElement Then
+                Exit While
+            End If
+
+            'Search for start element/node named Affiliates_FORM
+            XmlTxtRdr.Read()
+            XmlTxtRdr.ReadToFollowing("Affiliates_FORM").ToString()
+
+            'Just in case has no data
+            If XmlTxtRdr.IsEmptyElement Then
+                Exit Sub
+            End If
+
+            'get all or part of document contents and makes it into a string
+            Dim xx1 As Object = XmlTxtRdr.ReadInnerXml
+
+            ' Only an exact "Y" checks the box; "y" or "N" leave it as it is, and nothing here
+            ' ever unchecks it.
+            If xx1.ToString <> "" And xx1.ToString <> "True".ToString() And xx1.ToString = "Y" Then
+                afillitCheckBox.CheckState = CheckState.Checked
+            End If
+        End While
+    End Sub
+
+    Sub fillfrthdwnld()
+        Dim XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
+        XmlTxtRdr.XmlResolver = Nothing
+
+        'Don't create nodes for whitespace
+        XmlTxtRdr.WhitespaceHandling = System.Xml.WhitespaceHandling.None
+        XmlTxtRdr.Read()
+        XmlTxtRdr.Read()
+
+        While Not XmlTxtRdr.EOF
+            XmlTxtRdr.Read()
+
+            If Not XmlTxtRdr.IsStartElement Then
+                Exit While
+            End If
+
+            'Search for start element/node named Additional_Download_URL_2
+            XmlTxtRdr.Read()
+            XmlTxtRdr.ReadToFollowing("Additional_Download_URL_2").ToString()
+
+            'Just in case has no data
+            If XmlTxtRdr.IsEmptyElement Then
+                Exit Sub
+            End If
+
+            'get all or part of document contents and makes it into a string
+            Dim xx1 As Object = XmlTxtRdr.ReadInnerXml
+
+            If xx1.ToString <> "" And xx1.ToString <> "True".ToString() Then
+                additionaltwo.Text = xx1.ToString
+            End If
+        End While
+    End Sub
+    Sub fillprmrydwnld()
+        Dim XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
+        XmlTxtRdr.XmlResolver = Nothing
+
+        'Don't create nodes for whitespace
+        XmlTxtRdr.WhitespaceHandling = System.Xml.WhitespaceHandling.None
+        XmlTxtRdr.Read()
+        XmlTxtRdr.Read()
+
+        While Not XmlTxtRdr.EOF
+            XmlTxtRdr.Read()
+
+            If Not XmlTxtRdr.IsStartElement Then
+                Exit While
+            End If
+
+            'Search for start element/node named Primary_Download_URL
+            XmlTxtRdr.Read()
+            XmlTxtRdr.ReadToFollowing("Primary_Download_URL").ToString()
+
+            'Just in case has no data
+            If XmlTxtRdr.IsEmptyElement Then
+                Exit Sub
+            End If
+
+            'get all or part of document contents and makes it into a string
+            Dim xx1 As Object = XmlTxtRdr.ReadInnerXml
+
+            If xx1.ToString <> "" And xx1.ToString <> "True".ToString() Then
+                primarydown.Text = xx1.ToString
+            End If
+        End While
+    End Sub
+
+    Sub fillscrnshot()
+        Dim XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
+        XmlTxtRdr.XmlResolver = Nothing
+
+        'Don't create nodes for whitespace
+        XmlTxtRdr.WhitespaceHandling = System.Xml.WhitespaceHandling.None
+        XmlTxtRdr.Read()
+        XmlTxtRdr.Read()
+
+        While Not XmlTxtRdr.EOF
+            XmlTxtRdr.Read()
+
+            If Not XmlTxtRdr.IsStartElement Then
+                Exit While
+            End If
+
+            'Search for start element/node named Application_Screenshot_URL
+            XmlTxtRdr.Read()
+            XmlTxtRdr.ReadToFollowing("Application_Screenshot_URL").ToString()
+
+            'Just in case has no data
+            If XmlTxtRdr.IsEmptyElement Then
+                Exit Sub
+            End If
+
+            'get all or part of document contents and makes it into a string
+            Dim xx1 As Object = XmlTxtRdr.ReadInnerXml
+
+            If xx1.ToString <> "" And xx1.ToString <> "True".ToString() Then
+                screeenshot.Text = xx1.ToString
+            End If
+        End While
+    End Sub
+
+End Class
