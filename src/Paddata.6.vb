@@ -528,17 +528,6 @@ Partial Public Class Paddata
             End If
         End If
     End Sub
-   ' Buy Online
-   Private Sub BuyOnlineNowToolStripMenuItem_Click(ByVal sender As System.Object, _
-    ByVal e As System.EventArgs)
-
-        Dim weburl As String = "http://www.ixravosoftware.com/xmlpadcreator.html"
-        ' Shell runs the browser from this fixed path and throws if the executable is not found
-        ' there.
-        Shell("C:\Program Files\Internet Explorer\iexplore.exe " & weburl, AppWinStyle.NormalFocus)
-
-    End Sub
-
    ' Time label handler
 
    Private Sub txtTime_TextChanged(ByVal sender As System.Object, _
