@@ -1,0 +1,93 @@
+Imports System.Reflection
+Imports Microsoft.Win32
+
+''' <summary>
+''' Answers the modal forms (message boxes and file dialogs) that the program opens while a test
+''' runs, one reply each in the order they open, and keeps what each one said.
+''' </summary>
+Friend NotInheritable Class Answers
+    Implements IDisposable
+
+    ''' <summary>Each message box's text, and each file dialog's title and offered file name.</summary>
+    Public ReadOnly Said As New List(Of String)
+    Private ReadOnly replies As Queue(Of String)
+    Private ReadOnly answered As New HashSet(Of Form)
+    Private WithEvents clock As New Timer With {.Interval = 100, .Enabled = True}
+
+    ''' <summary>
+    ''' A reply is a message box button's text ("Yes", "No") or the path a file dialog chooses
+    ''' (Nothing cancels it). Forms beyond the replies get a message box's first button, or Cancel.
+    ''' </summary>
+    Public Sub New(ParamArray replies() As String)
+        Me.replies = New Queue(Of String)(replies)
+    End Sub
+
+    Private Sub clock_Tick(sender As Object, e As EventArgs) Handles clock.Tick
+        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso Not answered.Contains(f)).ToList()
+            answered.Add(box)
+            Dim reply = If(replies.Count > 0, replies.Dequeue(), Nothing)
+            Dim buttons = box.Controls.OfType(Of Button)().ToList()
+            Dim message = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            If message IsNot Nothing Then
+                Said.Add(message.GetValue(box))
+                Dim button = If(buttons.FirstOrDefault(Function(b) b.Text = reply), buttons(0))
+                button.PerformClick()
+            Else
+                Dim name = box.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                Said.Add(box.Text & ": " & name.Text)
+                If reply IsNot Nothing Then name.Text = reply
+                buttons.First(Function(b) If(reply Is Nothing, b.Text = "Cancel", b.Text = "Open" OrElse b.Text = "Save")).PerformClick()
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        clock.Dispose()
+    End Sub
+End Class
+
+''' <summary>
+''' Each test starts as a new user, with no program key in the registry, and closes every form it
+''' opened.
+''' </summary>
+Public MustInherit Class ProgramTest
+    Implements IDisposable
+
+    Protected Const ProgramKey As String = "SOFTWARE\Ixravo Pad File Creator"
+    Protected ReadOnly Folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+
+    Protected Sub New()
+        Registry.CurrentUser.DeleteSubKeyTree(ProgramKey, False)
+    End Sub
+
+    ''' <summary>Shows a main window the way the program starts it, which runs Paddata_Load.</summary>
+    Friend Function Start() As Paddata
+        Dim window As New Paddata
+        window.Show()
+        Application.DoEvents()
+        Return window
+    End Function
+
+    ''' <summary>Copies a file of tests/data into this test's folder.</summary>
+    Protected Function DataFile(name As String) As String
+        Dim path = IO.Path.Combine(Folder, name)
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", name), path)
+        Return path
+    End Function
+
+    ''' <summary>Start &gt; Open File on path, answering testmaker's question if it asks.</summary>
+    Friend Function Open(window As Paddata, path As String, ParamArray more() As String) As List(Of String)
+        Using answers As New Answers({path}.Concat(more).ToArray())
+            window.FilopenMenuItem1.PerformClick()
+            Return answers.Said
+        End Using
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each window In Application.OpenForms.Cast(Of Form)().ToList()
+            window.Dispose()
+        Next
+        Registry.CurrentUser.DeleteSubKeyTree(ProgramKey, False)
+        IO.Directory.Delete(Folder, True)
+    End Sub
+End Class
