@@ -82,7 +82,7 @@ Partial Public Class Paddata
 
 
         ' A missing element selects index 3. Any text not matched below selects index 1.
-        isproperty = "No Support"
+        isproperty = "No support"
         While (Not xmlFile.EOF)
             xmlFile.Read()
             If (Not xmlFile.IsStartElement) Then
@@ -113,14 +113,14 @@ Partial Public Class Paddata
         If isproperty.ToString = "Install and Uninstall" Then
             insptag = 1
         End If
-        If isproperty.ToString = " Uninstall Only" Then
+        If isproperty.ToString = "Uninstall Only" Then
             insptag = 2
         End If
-        If isproperty.ToString = "No Support" Then
+        If isproperty.ToString = "No support" Then
             insptag = 3
         End If
         ' The indexes assume the combo box items are in the order Install Only, Install and
-        ' Uninstall, Uninstall Only, No Support.
+        ' Uninstall, Uninstall Only, No support.
         InstsupComboBox.SelectedIndex = insptag
     End Sub
     ''' <summary>

@@ -225,7 +225,7 @@ Partial Public Class Paddata
      ByVal e As System.EventArgs) Handles FilopenMenuItem1.Click
         ' Fields that the new file may not supply are cleared first, so values from a previously
         ' loaded file don't remain.
-        For Each i As Integer In Me.opersyschks.CheckedIndices
+        For Each i As Integer In New ArrayList(Me.opersyschks.CheckedIndices)
             Me.opersyschks.SetItemChecked(i, False)
         Next
         additionalone.Text = ""

@@ -299,7 +299,7 @@ handler:
             gamelngth = Len(line.ToString)
             charlngth = gamelngth - 16
             reversee = Microsoft.VisualBasic.Strings.Right(line.ToString, pageeplc)
-            pageloop = InStr(12, reversee, "_")
+            pageloop = InStr(1, reversee, "_")
             grabvendrdome = Microsoft.VisualBasic.Left(reversee.ToString, pageloop)
             firstsrvver = InStr(4, grabvendrdome, "_") - 1
             ctgaffname = Microsoft.VisualBasic.Left(grabvendrdome.ToString, firstsrvver)

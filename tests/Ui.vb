@@ -83,6 +83,42 @@ Public MustInherit Class ProgramTest
         End Using
     End Function
 
+    ''' <summary>The text boxes that Save writes and Open reads back.</summary>
+    Protected Shared ReadOnly SavedBoxes As String() = {"companee", "addrone", "address2", "citytown", "stateprovince", "zipcode", "country", "compsite", "authorfirst", "authorlast", "authoremail", "contactfirst", "contactlast", "contactemale", "salesemail", "saportemail", "generalemail", "salesphone", "saportphone", "manephone", "programnam", "versionnumber", "costus", "costother", "recentchanges", "sysrequirements", "sizeinKbsbox", "expirecownt", "expireswth", "otherexpire", "keewords", "fortyfivechar", "eightychar", "twofiftydesc", "fourfiftydesc", "twothoudesc", "appinfo", "apporder", "screeenshot", "programicon", "padxmlfile", "primarydown", "secondarydown", "additionalone", "additionaltwo", "distperm", "eulaagree", "afillorderBox", "vendorIDbox", "prodIDbox", "comisnRateBox"}
+
+    ''' <summary>
+    ''' Fills every field that Save checks or writes, each box with its own name and a number, and
+    ''' checks paidBox, as a registered copy has it.
+    ''' </summary>
+    Friend Shared Sub Fill(window As Paddata)
+        window.paidBox.Checked = True
+        window.afillitCheckBox.Checked = True
+        window.AffilcomboBox.SelectedItem = "Kagi"
+        For Each name In SavedBoxes
+            window.Controls.Find(name, True)(0).Text = name & " 7"
+        Next
+        window.sizeinKbsbox.Text = "1500"
+        window.padxmlfile.Text = "http://www.samplesoft.example/pad/tool.xml"
+        window.DateTimePicker1.Value = New Date(2023, 11, 4)
+        window.ReleaseTypeBox.SelectedItem = "Freeware"
+        window.relstatComboBox.SelectedItem = "Beta"
+        window.InstsupComboBox.SelectedItem = "Install and Uninstall"
+        window.Catclassbox.SelectedItem = "Games & Entertainment::Puzzle & Word Games"
+        window.yup.Checked = True
+        For Each os In {"WinXP", "Win7 x64", "Mac OS X"}
+            window.opersyschks.SetItemChecked(window.opersyschks.Items.IndexOf(os), True)
+        Next
+        window.languge.SetItemChecked(window.languge.Items.IndexOf("Assamese"), True)
+    End Sub
+
+    ''' <summary>Start &gt; Save File, answering the save dialog with path.</summary>
+    Friend Function Save(window As Paddata, path As String) As List(Of String)
+        Using answers As New Answers(path)
+            window.SaveFileToolStripMenuItem.PerformClick()
+            Return answers.Said
+        End Using
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each window In Application.OpenForms.Cast(Of Form)().ToList()
             window.Dispose()
