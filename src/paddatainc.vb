@@ -458,11 +458,11 @@ closereader:
         Dim ikl, index, chckcnt As Integer
         chckcnt = 0
 
-        For Each index In Me.languge.CheckedIndices
+        For Each index In New ArrayList(Me.languge.CheckedIndices)
             chckcnt += 1
             If chckcnt > 1 Then
                 MsgBox(chckcnt.ToString & " languages selected!" & Chr(13) & "Only one language can be checked!" & Chr(13) & "Please select only one language!", MsgBoxStyle.Exclamation)
-                For Each ikl In Me.languge.CheckedIndices
+                For Each ikl In New ArrayList(Me.languge.CheckedIndices)
                     languge.SetItemChecked(ikl, False)
                 Next
             End If

@@ -22,7 +22,7 @@ Public Class RecentTests
         window.ClearListToolStripMenuItem.PerformClick()
         Assert.False(window.Xmlfile1ToolStripMenuItem.Available)
         Assert.False(window.ClearListToolStripMenuItem.Available)
-        Assert.Null(Registry.CurrentUser.OpenSubKey(ProgramKey & "\Recent Files"))
+        Assert.Null(Registry.CurrentUser.OpenSubKey(ProgramKey & "\\Recent Files"))
     End Sub
 
     <Fact>
@@ -37,7 +37,7 @@ Public Class RecentTests
         Next
 
         Assert.Equal({"FIVE", "TWO", "THREE", "FOUR"}, {window.Xmlfile1ToolStripMenuItem.Text, window.Xmlfile2ToolStripMenuItem.Text, window.Xmlfile3ToolStripMenuItem.Text, window.Xmlfile4ToolStripMenuItem.Text})
-        Using recent = Registry.CurrentUser.OpenSubKey(ProgramKey & "\Recent Files")
+        Using recent = Registry.CurrentUser.OpenSubKey(ProgramKey & "\\Recent Files")
             Assert.Equal(IO.Path.Combine(Folder, "three.xml"), recent.GetValue("Third Link"))
         End Using
     End Sub

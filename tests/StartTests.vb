@@ -5,7 +5,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub StartShowsTheMainWindowWithItsTabsTheNoticeAndTheRecentSlots()
-        Using recent = Registry.CurrentUser.CreateSubKey(ProgramKey & "\Recent Files")
+        Using recent = Registry.CurrentUser.CreateSubKey(ProgramKey & "\\Recent Files")
             recent.SetValue("File One", "SAMPLE TOOL")
             recent.SetValue("First Link", "/nowhere/sample.xml")
             recent.SetValue("File Three", "THIRD TOOL")

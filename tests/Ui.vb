@@ -1,5 +1,4 @@
 Imports System.Reflection
-Imports Microsoft.Win32
 
 ''' <summary>
 ''' Answers the modal forms (message boxes and file dialogs) that the program opens while a test
@@ -47,18 +46,14 @@ Friend NotInheritable Class Answers
 End Class
 
 ''' <summary>
-''' Each test starts as a new user, with no program key in the registry, and closes every form it
-''' opened.
+''' Each test runs as a new user in a process of its own (see tests/run), with a folder of its own,
+''' and closes every form it opened.
 ''' </summary>
 Public MustInherit Class ProgramTest
     Implements IDisposable
 
-    Protected Const ProgramKey As String = "SOFTWARE\Ixravo Pad File Creator"
+    Protected Const ProgramKey As String = "SOFTWARE\\Ixravo Pad File Creator"
     Protected ReadOnly Folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
-
-    Protected Sub New()
-        Registry.CurrentUser.DeleteSubKeyTree(ProgramKey, False)
-    End Sub
 
     ''' <summary>Shows a main window the way the program starts it, which runs Paddata_Load.</summary>
     Friend Function Start() As Paddata
@@ -71,7 +66,7 @@ Public MustInherit Class ProgramTest
     ''' <summary>Copies a file of tests/data into this test's folder.</summary>
     Protected Function DataFile(name As String) As String
         Dim path = IO.Path.Combine(Folder, name)
-        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", name), path)
+        IO.File.Copy(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(ProgramTest).Assembly.Location), "data", name), path)
         Return path
     End Function
 
@@ -119,11 +114,19 @@ Public MustInherit Class ProgramTest
         End Using
     End Function
 
+    ''' <summary>Lets the program's timers and messages run until done holds, for ten seconds at most.</summary>
+    Protected Shared Sub WaitFor(done As Func(Of Boolean))
+        Dim limit = Date.Now.AddSeconds(10)
+        Do Until done() OrElse Date.Now > limit
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each window In Application.OpenForms.Cast(Of Form)().ToList()
             window.Dispose()
         Next
-        Registry.CurrentUser.DeleteSubKeyTree(ProgramKey, False)
         IO.Directory.Delete(Folder, True)
     End Sub
 End Class
