@@ -100,10 +100,10 @@ Public MustInherit Class ProgramTest
         window.InstsupComboBox.SelectedItem = "Install and Uninstall"
         window.Catclassbox.SelectedItem = "Games & Entertainment::Puzzle & Word Games"
         window.yup.Checked = True
-        For Each os In {"WinXP", "Win7 x64", "Mac OS X"}
+        For Each os In {"WinXP", "Win7 x64", "Linux", "Linux Gnome"}
             window.opersyschks.SetItemChecked(window.opersyschks.Items.IndexOf(os), True)
         Next
-        window.languge.SetItemChecked(window.languge.Items.IndexOf("Assamese"), True)
+        window.languge.SetItemChecked(window.languge.Items.IndexOf("Malagasy"), True)
     End Sub
 
     ''' <summary>Start &gt; Save File, answering the save dialog with path.</summary>
