@@ -4,7 +4,7 @@ Partial Public Class Paddata
 
 	Public Sub fillprgrmname()
 		' The text of padtitle is used as the path of the description file.
-		Dim reader As New XmlTextReader(padtitle.Text.ToString)
+		Using reader As New XmlTextReader(padtitle.Text.ToString)
 		reader.WhitespaceHandling = WhitespaceHandling.None
 		reader.Read()
 		reader.Read()
@@ -18,14 +18,15 @@ Partial Public Class Paddata
 			' An empty element such as <Program_Name/> ends the search and leaves the box as it
 			' was.
 			If reader.IsEmptyElement Then Exit Sub
-			Dim boxage = reader.ReadInnerXml
+			Dim boxage = Net.WebUtility.HtmlDecode(reader.ReadInnerXml)
 			If Not boxage.ToString = "" And Not boxage.ToString = "True".ToString Then
 				programnam.Text = boxage.ToString
 			End If
 		End While
+		End Using
 	End Sub
 	Public Sub fillprgramvrsn()
-		Dim reader As New XmlTextReader(padtitle.Text.ToString)
+		Using reader As New XmlTextReader(padtitle.Text.ToString)
 		reader.WhitespaceHandling = WhitespaceHandling.None
 		reader.Read()
 		reader.Read()
@@ -35,16 +36,17 @@ Partial Public Class Paddata
 			reader.Read()
 			reader.ReadToFollowing("Program_Version").ToString()
 			If reader.IsEmptyElement Then Exit Sub
-			Dim boxage = reader.ReadInnerXml
+			Dim boxage = Net.WebUtility.HtmlDecode(reader.ReadInnerXml)
 			'Also reading the term "True" and blank nodes as a start element
 			If Not boxage.ToString = "" And Not boxage.ToString = "True".ToString Then
 				versionnumber.Text = boxage.ToString
 			End If
 		End While
+		End Using
 	End Sub
 
 	Public Sub fillthemonth()
-		Dim reader As New XmlTextReader(padtitle.Text.ToString)
+		Using reader As New XmlTextReader(padtitle.Text.ToString)
 		reader.WhitespaceHandling = WhitespaceHandling.None
 		reader.Read()
 		reader.Read()
@@ -53,15 +55,16 @@ Partial Public Class Paddata
 			If reader.IsStartElement = False Then Exit Sub
 			reader.Read()
 			reader.ReadToFollowing("Program_Release_Month").ToString()
-			If reader.IsEmptyElement Then Exit Sub
+			If reader.IsEmptyElement Or reader.EOF Then Exit Sub
 			Dim boxage = reader.ReadElementString("Program_Release_Month").ToString()
 			' A leading zero is dropped by keeping only the last character, so "07" becomes "7".
 			If Strings.Left(boxage, 1) = "0".ToString Then boxage = Strings.Right(boxage, 1)
 			releasemonth.Text = boxage.ToString
 		End While
+		End Using
 	End Sub
 	Public Sub filltheday()
-		Dim reader As New XmlTextReader(padtitle.Text.ToString)
+		Using reader As New XmlTextReader(padtitle.Text.ToString)
 		reader.WhitespaceHandling = WhitespaceHandling.None
 		reader.Read()
 		reader.Read()
@@ -70,14 +73,15 @@ Partial Public Class Paddata
 			If reader.IsStartElement = False Then Exit Sub
 			reader.Read()
 			reader.ReadToFollowing("Program_Release_Day").ToString()
-			If reader.IsEmptyElement Then Exit Sub
+			If reader.IsEmptyElement Or reader.EOF Then Exit Sub
 			Dim boxage = reader.ReadElementString("Program_Release_Day").ToString()
 			If Strings.Left(boxage, 1) = "0".ToString Then boxage = Strings.Right(boxage, 1)
 			releaseday.Text = boxage.ToString
 		End While
+		End Using
 	End Sub
 	Public Sub filltheyear()
-		Dim reader As New XmlTextReader(padtitle.Text.ToString)
+		Using reader As New XmlTextReader(padtitle.Text.ToString)
 		reader.WhitespaceHandling = WhitespaceHandling.None
 		reader.Read()
 		reader.Read()
@@ -90,17 +94,21 @@ Partial Public Class Paddata
 			reader.Read()
 			reader.ReadToFollowing("Program_Release_Year").ToString()
 			If reader.IsEmptyElement Then Exit Sub
+			If reader.EOF Then Exit While
 			Dim boxage = reader.ReadElementString("Program_Release_Year").ToString()
 			releaseyear.Text = boxage.ToString
 		End While
 		' The date is built in month/day/year order from the boxes, so fillthemonth and filltheday
-		' must run before this. CDate parses it with the current culture's date settings.
+		' must run before this. It is read in that order whatever the culture, and text that is no
+		' date, such as an empty box, leaves the picker unchanged.
 		Dim dtmdy As String = releasemonth.Text.ToString & "/" & releaseday.Text.ToString & "/" & releaseyear.Text.ToString
+		Dim released As Date
 		'relocate the datepicker to the datetime in Program_Release_Year and Program_Release_Month and Program_Release_Day
-		DateTimePicker1.Value = CDate(dtmdy.ToString)
+		If Date.TryParse(dtmdy.ToString, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, released) Then DateTimePicker1.Value = released
+		End Using
 	End Sub
 	Public Sub fillusdollrs()
-		Dim reader As New XmlTextReader(padtitle.Text.ToString)
+		Using reader As New XmlTextReader(padtitle.Text.ToString)
 		reader.WhitespaceHandling = WhitespaceHandling.None
 		reader.Read()
 		reader.Read()
@@ -110,15 +118,16 @@ Partial Public Class Paddata
 			reader.Read()
 			reader.ReadToFollowing("Program_Cost_Dollars").ToString()
 			If reader.IsEmptyElement Then Exit Sub
-			Dim boxage = reader.ReadInnerXml
+			Dim boxage = Net.WebUtility.HtmlDecode(reader.ReadInnerXml)
 			'Also reading the term "True" and blank nodes as a start element
 			If Not boxage.ToString = "" And Not boxage.ToString = "True".ToString Then
 				costus.Text = boxage.ToString
 			End If
 		End While
+		End Using
 	End Sub
 	Public Sub fillothrcrrncy()
-		Dim reader As New XmlTextReader(padtitle.Text.ToString)
+		Using reader As New XmlTextReader(padtitle.Text.ToString)
 		reader.WhitespaceHandling = WhitespaceHandling.None
 		reader.Read()
 		reader.Read()
@@ -128,7 +137,7 @@ Partial Public Class Paddata
 			reader.Read()
 			reader.ReadToFollowing("Program_Cost_Other_Code").ToString()
 			If reader.IsEmptyElement Then Exit Sub
-			Dim boxage = reader.ReadInnerXml
+			Dim boxage = Net.WebUtility.HtmlDecode(reader.ReadInnerXml)
 			countrycodeBox.Text = boxage.ToString
 		End While
 		' x starts at -1 so that it tracks the index of the current item in the For Each loop.
@@ -145,9 +154,10 @@ Partial Public Class Paddata
 				Exit Sub
 			End If
 		Next value
+		End Using
 	End Sub
 	Public Sub fillprogtype()
-		Dim reader As New XmlTextReader(padtitle.Text.ToString)
+		Using reader As New XmlTextReader(padtitle.Text.ToString)
 		reader.WhitespaceHandling = WhitespaceHandling.None
 		reader.Read()
 		reader.Read()
@@ -159,7 +169,7 @@ Partial Public Class Paddata
 			reader.Read()
 			reader.ReadToFollowing("Program_Type").ToString()
 			If reader.IsEmptyElement Then Exit Sub
-			Dim boxage = reader.ReadInnerXml
+			Dim boxage = Net.WebUtility.HtmlDecode(reader.ReadInnerXml)
 			'Also reading the term "True" and blank nodes as a start element
 			If Not boxage.ToString = "" And Not boxage.ToString = "True".ToString Then
 				year = boxage.ToString
@@ -175,5 +185,6 @@ Partial Public Class Paddata
 		If year.ToString = "Shareware" Then xYear = 4
 		If year.ToString = "Trialware" Then xYear = 5
 		ReleaseTypeBox.SelectedIndex = xYear
+		End Using
 	End Sub
 End Class

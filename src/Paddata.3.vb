@@ -10,6 +10,7 @@ Partial Public Class Paddata
         ' Each fill routine opens its own reader on padtitle.Text, so the box must hold a readable
         ' file path before any of them runs.
         xmlFile = New System.Xml.XmlTextReader(padtitle.Text.ToString)
+        Using xmlFile
         xmlFile.WhitespaceHandling = Xml.WhitespaceHandling.None
         xmlFile.Read()
         Dim isproperty As String
@@ -36,7 +37,7 @@ Partial Public Class Paddata
             If (xmlFile.IsEmptyElement) Then
                 Exit Sub
             Else
-                readinnerxml = xmlFile.ReadInnerXml
+                readinnerxml = Net.WebUtility.HtmlDecode(xmlFile.ReadInnerXml)
                 ' Blank values and the literal text "True" are ignored. Of the values accepted,
                 ' the last one read is kept.
                 If (Not readinnerxml.ToString = "") And (Not readinnerxml.ToString = "True".ToString) Then
@@ -69,10 +70,12 @@ Partial Public Class Paddata
         ' The indexes assume the combo box items are in the order Alpha, Beta, Major Update, Minor
         ' Update, New Release.
         relstatComboBox.SelectedIndex = rlstattag
+        End Using
     End Sub
     Public Sub fillinstllaport()
         Dim xmlFile
         xmlFile = New System.Xml.XmlTextReader(padtitle.Text.ToString)
+        Using xmlFile
         xmlFile.WhitespaceHandling = Xml.WhitespaceHandling.None
         xmlFile.Read()
         Dim isproperty As String
@@ -95,7 +98,7 @@ Partial Public Class Paddata
             If (xmlFile.IsEmptyElement) Then
                 Exit Sub
             Else
-                readinnerxml = xmlFile.ReadInnerXml
+                readinnerxml = Net.WebUtility.HtmlDecode(xmlFile.ReadInnerXml)
 
                 If (Not readinnerxml.ToString = "") And (Not readinnerxml.ToString = "True".ToString) Then
 
@@ -122,6 +125,7 @@ Partial Public Class Paddata
         ' The indexes assume the combo box items are in the order Install Only, Install and
         ' Uninstall, Uninstall Only, No support.
         InstsupComboBox.SelectedIndex = insptag
+        End Using
     End Sub
     ''' <summary>
     ''' Copies Program_OS_Support into currntoprsystms, then checks up to four names from that
@@ -130,6 +134,7 @@ Partial Public Class Paddata
     Public Sub filloperatngsys()
         Dim xmlFile
         xmlFile = New System.Xml.XmlTextReader(padtitle.Text.ToString)
+        Using xmlFile
         xmlFile.WhitespaceHandling = Xml.WhitespaceHandling.None
         xmlFile.Read()
 
@@ -153,7 +158,7 @@ Partial Public Class Paddata
             If (xmlFile.IsEmptyElement) Then
                 Exit Sub
             Else
-                readinnerxml = xmlFile.ReadInnerXml
+                readinnerxml = Net.WebUtility.HtmlDecode(xmlFile.ReadInnerXml)
                 If (Not readinnerxml.ToString = "") And (Not readinnerxml.ToString = "True".ToString) Then
 
                     ' If no value is found, currntoprsystms keeps its previous text, and that text
@@ -198,6 +203,7 @@ Partial Public Class Paddata
         If oscount = 3 Then
             pickfourOs()
         End If
+        End Using
 
     End Sub
     ''' <summary>
@@ -369,6 +375,7 @@ Partial Public Class Paddata
 
         Dim xmlFile
         xmlFile = New System.Xml.XmlTextReader(padtitle.Text.ToString)
+        Using xmlFile
         xmlFile.WhitespaceHandling = Xml.WhitespaceHandling.None
         xmlFile.Read()
         Dim isproperty As String
@@ -392,7 +399,7 @@ Partial Public Class Paddata
             If (xmlFile.IsEmptyElement) Then
                 Exit Sub
             Else
-                readinnerxml = xmlFile.ReadInnerXml
+                readinnerxml = Net.WebUtility.HtmlDecode(xmlFile.ReadInnerXml)
                 ' Unlike the other fields, the text "True" is accepted here.
                 If Not readinnerxml.ToString = "" Then
                     curlanguagbox.Text = readinnerxml.ToString
@@ -409,6 +416,7 @@ Partial Public Class Paddata
                 Exit Sub
             End If
         Next
+        End Using
 
     End Sub
     ''' <summary>
@@ -418,6 +426,7 @@ Partial Public Class Paddata
     Public Sub fillothrcost()
         Dim xmlFile
         xmlFile = New System.Xml.XmlTextReader(padtitle.Text.ToString)
+        Using xmlFile
         xmlFile.WhitespaceHandling = Xml.WhitespaceHandling.None
         xmlFile.Read()
 
@@ -438,7 +447,7 @@ Partial Public Class Paddata
             If (xmlFile.IsEmptyElement) Then
                 Exit Sub
             Else
-                readinnerxml = xmlFile.ReadInnerXml
+                readinnerxml = Net.WebUtility.HtmlDecode(xmlFile.ReadInnerXml)
 
                 If (Not readinnerxml.ToString = "") And (Not readinnerxml.ToString = "True".ToString) Then
 
@@ -447,6 +456,7 @@ Partial Public Class Paddata
 
             End If
         End While
+        End Using
 
     End Sub
 

@@ -13,7 +13,7 @@ Partial Public Class Paddata
     ''' </summary>
     Public Sub testmaker()
         Dim ter As Boolean
-        Dim ans As Object = New XmlTextReader(padtitle.Text.ToString)
+        Using ans As Object = New XmlTextReader(padtitle.Text.ToString)
         With ans
             .WhitespaceHandling = WhitespaceHandling.None
             ' With no resolver, the reader does not fetch external DTDs or entities named in the
@@ -60,6 +60,7 @@ Partial Public Class Paddata
         Loop
 
         ans.Close()
+        End Using
     End Sub
 
     ''' <summary>
@@ -68,7 +69,7 @@ Partial Public Class Paddata
     ''' </summary>
     Public Sub fillcompanynme()
         Dim pos As Object
-        Dim gide As Object = New XmlTextReader(padtitle.Text.ToString)
+        Using gide As Object = New XmlTextReader(padtitle.Text.ToString)
         With gide
             .WhitespaceHandling = WhitespaceHandling.None
             .XmlResolver = Nothing
@@ -86,13 +87,15 @@ Partial Public Class Paddata
             ' A self-closing tag such as <Company_Name/> ends the method and leaves the box
             ' unchanged.
             If gide.IsEmptyElement Then Exit Sub
-            pos = gide.ReadInnerXml()
+            ' The inner XML keeps "&" as "&amp;" and so on, so it is decoded before it is shown.
+            pos = Net.WebUtility.HtmlDecode(gide.ReadInnerXml())
             ' The box is overwritten only by a value that is non-empty and not the literal "True".
             ' A missing tag gives "", so earlier text stays.
             If Not pos.ToString() = "" And Not pos.ToString = "True".ToString Then
                 companee.Text = pos.ToString()
             End If
         Loop
+        End Using
     End Sub
 
     ''' <summary>
@@ -176,7 +179,7 @@ Partial Public Class Paddata
         Dim newtext As String
         Dim gun As Integer
         Dim grab As String
-        Dim myreader As StreamReader = New StreamReader(padtitle.Text.ToString())
+        Using myreader As StreamReader = New StreamReader(padtitle.Text.ToString())
         Dim mysline As String = ""
         Dim others As String
         Dim allrate As Integer
@@ -209,11 +212,13 @@ Partial Public Class Paddata
         newtext = Microsoft.VisualBasic.Right(mysline.ToString, rightex)
         ' Finds the first "_" at or after character 12 of newtext, for example at position 15.
         ' strname is then the first 15 characters, including that underscore.
+        ' Without such an underscore the line holds no affiliate name, and the affiliate fills
+        ' are skipped.
         fone = InStr(12, newtext, "_")
+        If fone = 0 Then GoTo finised
         strname = Microsoft.VisualBasic.Left(newtext.ToString, fone)
         ' This is the first underscore anywhere in strname, which may come before position 12. If
-        ' it is at 6, stickin is the first 5 characters. With no underscore at all, gun is -1 and
-        ' Left throws.
+        ' it is at 6, stickin is the first 5 characters.
         gun = InStr(1, strname, "_") - 1
         stickin = Microsoft.VisualBasic.Left(strname.ToString, gun)
         theaffbox.Text = stickin.ToString
@@ -225,6 +230,7 @@ Partial Public Class Paddata
         Call fillproductrid()
         Call fillcomrate()
 finised:
+        End Using
     End Sub
 
     ''' <summary>
@@ -232,7 +238,7 @@ finised:
     ''' </summary>
     Public Sub fillradio()
         Dim pos As Object
-        Dim gide As Object = New XmlTextReader(padtitle.Text.ToString)
+        Using gide As Object = New XmlTextReader(padtitle.Text.ToString)
         With gide
             .WhitespaceHandling = WhitespaceHandling.None
             .XmlResolver = Nothing
@@ -248,7 +254,7 @@ finised:
             gide.Read()
             gide.ReadToFollowing("Has_Expire_Info").ToString()
             If gide.IsEmptyElement Then Exit Sub
-            pos = gide.ReadInnerXml()
+            pos = Net.WebUtility.HtmlDecode(gide.ReadInnerXml())
             ' Only the exact, case-sensitive values "Y" and "N" select a button. Any other value
             ' leaves both buttons as they were.
             If Not pos.ToString() = "" And pos.ToString = "Y".ToString Then
@@ -258,12 +264,13 @@ finised:
                 nope.Checked = True
             End If
         Loop
+        End Using
 
     End Sub
 
     Public Sub fillexpbasdon()
         Dim pos As Object
-        Dim gide As Object = New XmlTextReader(padtitle.Text.ToString)
+        Using gide As Object = New XmlTextReader(padtitle.Text.ToString)
         With gide
             .WhitespaceHandling = WhitespaceHandling.None
             .XmlResolver = Nothing
@@ -279,17 +286,18 @@ finised:
             gide.Read()
             gide.ReadToFollowing("Expire_Based_On").ToString()
             If gide.IsEmptyElement Then Exit Sub
-            pos = gide.ReadInnerXml()
+            pos = Net.WebUtility.HtmlDecode(gide.ReadInnerXml())
             If Not pos.ToString() = "" And Not pos.ToString = "True".ToString Then
                 expireswth.Text = pos.ToString()
             End If
         Loop
+        End Using
 
     End Sub
 
     Public Sub filleula()
         Dim pos As Object
-        Dim gide As Object = New XmlTextReader(padtitle.Text.ToString)
+        Using gide As Object = New XmlTextReader(padtitle.Text.ToString)
         With gide
             .WhitespaceHandling = WhitespaceHandling.None
             .XmlResolver = Nothing
@@ -305,17 +313,18 @@ finised:
             gide.Read()
             gide.ReadToFollowing("EULA").ToString()
             If gide.IsEmptyElement Then Exit Sub
-            pos = gide.ReadInnerXml()
+            pos = Net.WebUtility.HtmlDecode(gide.ReadInnerXml())
             If Not pos.ToString() = "" And Not pos.ToString = "True".ToString Then
                 eulaagree.Text = pos.ToString()
             End If
         Loop
+        End Using
 
     End Sub
 
     Public Sub filldistperm()
         Dim pos As Object
-        Dim gide As Object = New XmlTextReader(padtitle.Text.ToString)
+        Using gide As Object = New XmlTextReader(padtitle.Text.ToString)
         With gide
             .WhitespaceHandling = WhitespaceHandling.None
             .XmlResolver = Nothing
@@ -331,17 +340,18 @@ finised:
             gide.Read()
             gide.ReadToFollowing("Distribution_Permissions").ToString()
             If gide.IsEmptyElement Then Exit Sub
-            pos = gide.ReadInnerXml()
+            pos = Net.WebUtility.HtmlDecode(gide.ReadInnerXml())
             If Not pos.ToString() = "" And Not pos.ToString = "True".ToString Then
                 distperm.Text = pos.ToString()
             End If
         Loop
+        End Using
 
     End Sub
 
     Public Sub filladtnldwn()
         Dim pos As Object
-        Dim gide As Object = New XmlTextReader(padtitle.Text.ToString)
+        Using gide As Object = New XmlTextReader(padtitle.Text.ToString)
         With gide
             .WhitespaceHandling = WhitespaceHandling.None
             .XmlResolver = Nothing
@@ -357,17 +367,18 @@ finised:
             gide.Read()
             gide.ReadToFollowing("Additional_Download_URL_1").ToString()
             If gide.IsEmptyElement Then Exit Sub
-            pos = gide.ReadInnerXml()
+            pos = Net.WebUtility.HtmlDecode(gide.ReadInnerXml())
             If Not pos.ToString() = "" And Not pos.ToString = "True".ToString Then
                 additionalone.Text = pos.ToString()
             End If
         Loop
+        End Using
 
     End Sub
 
     Public Sub fillscndrydwn()
         Dim pos As Object
-        Dim gide As Object = New XmlTextReader(padtitle.Text.ToString)
+        Using gide As Object = New XmlTextReader(padtitle.Text.ToString)
         With gide
             .WhitespaceHandling = WhitespaceHandling.None
             .XmlResolver = Nothing
@@ -383,11 +394,12 @@ finised:
             gide.Read()
             gide.ReadToFollowing("Secondary_Download_URL").ToString()
             If gide.IsEmptyElement Then Exit Sub
-            pos = gide.ReadInnerXml()
+            pos = Net.WebUtility.HtmlDecode(gide.ReadInnerXml())
             If Not pos.ToString() = "" And Not pos.ToString = "True".ToString Then
                 secondarydown.Text = pos.ToString()
             End If
         Loop
+        End Using
 
     End Sub
 

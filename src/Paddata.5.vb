@@ -9,7 +9,7 @@ Partial Public Class Paddata
     ''' </summary>
     Public Sub fillproductrid()
         ' Declared as Object, so every reader call below is late bound and resolved at run time.
-        Dim XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
+        Using XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
         ' With no resolver, external DTDs and entities named in the file are not fetched.
         XmlTxtRdr.XmlResolver = Nothing
 
@@ -48,20 +48,21 @@ Partial Public Class Paddata
             End If
 
             'get all or part of document contents and makes it into a string
-            Dim xx1 As Object = XmlTxtRdr.ReadInnerXml
+            Dim xx1 As Object = Net.WebUtility.HtmlDecode(XmlTxtRdr.ReadInnerXml)
 
             'check for contents to prodIDbox
             'use empty string or qoute as datatype string
             If xx1.ToString <> "" And xx1.ToString <> "True".ToString() Then
-                ' ReadInnerXml returns raw markup, so "A &amp; B" stays escaped and nested tags
-                ' are copied as text.
+                ' ReadInnerXml returns raw markup, which HtmlDecode turns back into text, so
+                ' "A &amp; B" becomes "A & B"; nested tags are copied as text.
                 prodIDbox.Text = xx1.ToString
             End If
         End While
+        End Using
     End Sub
 
     Public Sub fillvendrid()
-        Dim XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
+        Using XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
         XmlTxtRdr.XmlResolver = Nothing
 
         'Don't create nodes for whitespace
@@ -84,7 +85,7 @@ Partial Public Class Paddata
             XmlTxtRdr.ReadToFollowing(prdschr).ToString()
 
             'Just in case has no data
-            If XmlTxtRdr.IsEmptyElement Then
+            If XmlTxtRdr.IsEmptyElement Or XmlTxtRdr.EOF Then
                 Exit Sub
             End If
 
@@ -98,10 +99,11 @@ Partial Public Class Paddata
 
             End If
         End While
+        End Using
     End Sub
 
     Public Sub fillaffordpage()
-        Dim XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
+        Using XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
         XmlTxtRdr.XmlResolver = Nothing
 
         'Don't create nodes for whitespace
@@ -124,7 +126,7 @@ Partial Public Class Paddata
             XmlTxtRdr.ReadToFollowing(prdschr).ToString()
 
             'Just in case has no data
-            If XmlTxtRdr.IsEmptyElement Then
+            If XmlTxtRdr.IsEmptyElement Or XmlTxtRdr.EOF Then
                 Exit Sub
             End If
 
@@ -135,12 +137,13 @@ Partial Public Class Paddata
                 afillorderBox.Text = xx1.ToString
             End If
         End While
+        End Using
     End Sub
 
 
     Public Sub fillcomrate()
 
-        Dim XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
+        Using XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
         XmlTxtRdr.XmlResolver = Nothing
 
         'Don't create nodes for whitespace
@@ -170,7 +173,7 @@ Partial Public Class Paddata
 
 
             'get all or part of document contents and makes it into a string
-            Dim xx1 As Object = XmlTxtRdr.ReadInnerXml
+            Dim xx1 As Object = Net.WebUtility.HtmlDecode(XmlTxtRdr.ReadInnerXml)
 
             'check for contents to comisnRateBox
             'use empty string or qoute as datatype string
@@ -179,6 +182,7 @@ Partial Public Class Paddata
             End If
         End While
         XmlTxtRdr.close()
+        End Using
     End Sub
     Sub pickaffcategory()
         Dim i As Integer = 0
@@ -199,7 +203,7 @@ Partial Public Class Paddata
 
     End Sub
     Sub fillaffchckbox()
-        Dim XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
+        Using XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
         XmlTxtRdr.XmlResolver = Nothing
 
 
@@ -225,7 +229,7 @@ Partial Public Class Paddata
             End If
 
             'get all or part of document contents and makes it into a string
-            Dim xx1 As Object = XmlTxtRdr.ReadInnerXml
+            Dim xx1 As Object = Net.WebUtility.HtmlDecode(XmlTxtRdr.ReadInnerXml)
 
             ' Only an exact "Y" checks the box; "y" or "N" leave it as it is, and nothing here
             ' ever unchecks it.
@@ -233,10 +237,11 @@ Partial Public Class Paddata
                 afillitCheckBox.CheckState = CheckState.Checked
             End If
         End While
+        End Using
     End Sub
 
     Sub fillfrthdwnld()
-        Dim XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
+        Using XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
         XmlTxtRdr.XmlResolver = Nothing
 
         'Don't create nodes for whitespace
@@ -261,15 +266,16 @@ Partial Public Class Paddata
             End If
 
             'get all or part of document contents and makes it into a string
-            Dim xx1 As Object = XmlTxtRdr.ReadInnerXml
+            Dim xx1 As Object = Net.WebUtility.HtmlDecode(XmlTxtRdr.ReadInnerXml)
 
             If xx1.ToString <> "" And xx1.ToString <> "True".ToString() Then
                 additionaltwo.Text = xx1.ToString
             End If
         End While
+        End Using
     End Sub
     Sub fillprmrydwnld()
-        Dim XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
+        Using XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
         XmlTxtRdr.XmlResolver = Nothing
 
         'Don't create nodes for whitespace
@@ -294,16 +300,17 @@ Partial Public Class Paddata
             End If
 
             'get all or part of document contents and makes it into a string
-            Dim xx1 As Object = XmlTxtRdr.ReadInnerXml
+            Dim xx1 As Object = Net.WebUtility.HtmlDecode(XmlTxtRdr.ReadInnerXml)
 
             If xx1.ToString <> "" And xx1.ToString <> "True".ToString() Then
                 primarydown.Text = xx1.ToString
             End If
         End While
+        End Using
     End Sub
 
     Sub fillscrnshot()
-        Dim XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
+        Using XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
         XmlTxtRdr.XmlResolver = Nothing
 
         'Don't create nodes for whitespace
@@ -328,12 +335,13 @@ Partial Public Class Paddata
             End If
 
             'get all or part of document contents and makes it into a string
-            Dim xx1 As Object = XmlTxtRdr.ReadInnerXml
+            Dim xx1 As Object = Net.WebUtility.HtmlDecode(XmlTxtRdr.ReadInnerXml)
 
             If xx1.ToString <> "" And xx1.ToString <> "True".ToString() Then
                 screeenshot.Text = xx1.ToString
             End If
         End While
+        End Using
     End Sub
 
 End Class

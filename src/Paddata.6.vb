@@ -13,6 +13,7 @@ Partial Public Class Paddata
    Public Sub fillbytessize()
                 Dim dataReader As Object
                 dataReader = New XmlTextReader(padtitle.Text.ToString())
+                Using dataReader
                 dataReader.WhitespaceHandling = WhitespaceHandling.None
 
                 ' The two reads advance past the first nodes before the loop starts scanning.
@@ -29,13 +30,14 @@ Partial Public Class Paddata
             If dataReader.IsEmptyElement Then
                 Exit Sub
             End If
-            Dim bytesby = dataReader.ReadInnerXml
+            Dim bytesby = Net.WebUtility.HtmlDecode(dataReader.ReadInnerXml)
             ' An empty result or the literal text "True" leaves bytesBox unchanged.
             If bytesby.ToString <> "" And bytesby.ToString <> "True".ToString Then
                 bytesBox.Text = bytesby.ToString
             End If
 
         End While
+        End Using
     End Sub
     ''' <summary>
     ''' Reads File_Size_K the same way into sizeinKbsbox.
@@ -43,6 +45,7 @@ Partial Public Class Paddata
     Public Sub fillKbytssize()
                 Dim dataReader As Object
                 dataReader = New XmlTextReader(padtitle.Text.ToString())
+                Using dataReader
                 dataReader.WhitespaceHandling = WhitespaceHandling.None
 
                 dataReader.Read()
@@ -57,11 +60,12 @@ Partial Public Class Paddata
             If dataReader.IsEmptyElement Then
                 Exit Sub
             End If
-            Dim bytesinKbs = dataReader.ReadInnerXml
+            Dim bytesinKbs = Net.WebUtility.HtmlDecode(dataReader.ReadInnerXml)
             If bytesinKbs.ToString <> "" And bytesinKbs.ToString <> "True".ToString Then
                 sizeinKbsbox.Text = bytesinKbs.ToString
             End If
         End While
+        End Using
     End Sub
 
     ''' <summary>
@@ -72,6 +76,7 @@ Partial Public Class Paddata
                 Dim strSearch As String
                 Dim dataReader As Object
                 dataReader = New XmlTextReader(padtitle.Text.ToString())
+                Using dataReader
                 dataReader.WhitespaceHandling = WhitespaceHandling.None
 
                 dataReader.Read()
@@ -87,7 +92,7 @@ Partial Public Class Paddata
             End If
             dataReader.Read()
             Dim catclsnm As String = dataReader.ReadToFollowing("Program_Category_Class").ToString()
-            If dataReader.IsEmptyElement Then
+            If dataReader.IsEmptyElement Or dataReader.EOF Then
                 Exit While
             End If
 
@@ -111,6 +116,7 @@ Partial Public Class Paddata
 
             End If
         Next
+        End Using
     End Sub
 
    Public Sub filloperckbox()
@@ -119,10 +125,10 @@ Partial Public Class Paddata
                 Dim i, dex As Integer
                 catclsnb = ""
                 termlst = ""
-                ' The text must contain a comma. InStr returns 0 without one, and Strings.Left
-                ' then throws on the negative length. For example, "Win7,Win8" gives position 5
-                ' and a length of 4, so "Win7" is taken. Only that first system is checked.
-                dex = InStr(1, Me.currntoprsystms.Text.ToString, ",", CompareMethod.Binary) - 1
+                ' The text is searched with a comma added, so a single system without one is
+                ' taken whole. For example, "Win7,Win8" gives position 5 and a length of 4, so
+                ' "Win7" is taken. Only that first system is checked.
+                dex = InStr(1, Me.currntoprsystms.Text.ToString & ",", ",", CompareMethod.Binary) - 1
                 termlst = Strings.Left(Me.currntoprsystms.Text.ToString, dex)
         For i = 0 To Me.opersyschks.Items.Count - 1
 
@@ -139,6 +145,7 @@ Partial Public Class Paddata
    Public Sub fillrcntchnges()
                 Dim dataReader As Object
                 dataReader = New XmlTextReader(padtitle.Text.ToString())
+                Using dataReader
                 dataReader.WhitespaceHandling = WhitespaceHandling.None
 
                 dataReader.Read()
@@ -153,11 +160,12 @@ Partial Public Class Paddata
             If dataReader.IsEmptyElement Then
                 Exit Sub
             End If
-            Dim rcntchnges = dataReader.ReadInnerXml
+            Dim rcntchnges = Net.WebUtility.HtmlDecode(dataReader.ReadInnerXml)
             If rcntchnges.ToString <> "" And rcntchnges.ToString <> "True".ToString Then
                 recentchanges.Text = rcntchnges.ToString
             End If
         End While
+        End Using
     End Sub
 
     ''' <summary>
@@ -375,10 +383,12 @@ Partial Public Class Paddata
 
             stringtwobuyone = ""
 
+            subkey.Close()
             subkey = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Ixravo Pad File Creator\\Recent Files\\", False)
             ' A missing value comes back as the default 0, that is "0". Both "0" and "" count as
             ' no entry and leave the menu item as it was.
             stringtwobuyone = subkey.GetValue("File Four", 0).ToString
+            subkey.Close()
 
 
             If stringtwobuyone = "0" Then
@@ -390,7 +400,6 @@ Partial Public Class Paddata
                 Exit Sub
 
             End If
-            subkey.Close()
 
             Xmlfile4ToolStripMenuItem.Text = stringtwobuyone.ToString
             Xmlfile4ToolStripMenuItem.Visible = True
@@ -409,9 +418,11 @@ Partial Public Class Paddata
 
             stringtwobuyone = ""
 
+            subkey.Close()
             subkey = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Ixravo Pad File Creator\\Recent Files\\", False)
 
             stringtwobuyone = subkey.GetValue("File Three", 0).ToString
+            subkey.Close()
 
 
             If stringtwobuyone = "0" Then
@@ -423,7 +434,6 @@ Partial Public Class Paddata
                 Exit Sub
 
             End If
-            subkey.Close()
 
 
             Me.Xmlfile3ToolStripMenuItem.Text = stringtwobuyone.ToString
@@ -443,9 +453,11 @@ Partial Public Class Paddata
 
             stringtwobuyone = ""
 
+            subkey.Close()
             subkey = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Ixravo Pad File Creator\\Recent Files\\", False)
 
             stringtwobuyone = subkey.GetValue("File Two", 0).ToString
+            subkey.Close()
 
 
             If stringtwobuyone = "0" Then
@@ -457,7 +469,6 @@ Partial Public Class Paddata
                 Exit Sub
 
             End If
-            subkey.Close()
 
             Xmlfile2ToolStripMenuItem.Text = stringtwobuyone.ToString
             Xmlfile2ToolStripMenuItem.Visible = True
@@ -476,9 +487,11 @@ Partial Public Class Paddata
 
             stringtwobuyone = ""
 
+            subkey.Close()
             subkey = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Ixravo Pad File Creator\\Recent Files\\", False)
 
             stringtwobuyone = subkey.GetValue("File One", 0).ToString
+            subkey.Close()
 
 
             If stringtwobuyone = "0" Then
@@ -490,7 +503,6 @@ Partial Public Class Paddata
                 Exit Sub
 
             End If
-            subkey.Close()
 
 
             Xmlfile1ToolStripMenuItem.Text = stringtwobuyone.ToString

@@ -1532,7 +1532,7 @@ Partial Class Paddata
         Me.eightychar.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.eightychar.ForeColor = System.Drawing.SystemColors.Info
         Me.eightychar.Location = New System.Drawing.Point(329, 60)
-        Me.eightychar.MaxLength = 90
+        Me.eightychar.MaxLength = 80
         Me.eightychar.Name = "eightychar"
         Me.eightychar.Size = New System.Drawing.Size(414, 20)
         Me.eightychar.TabIndex = 2

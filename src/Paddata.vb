@@ -67,7 +67,8 @@ Partial Public Class Paddata
             MsgBox("No 45 charachter description entered under 45-2000 Charachter tab")
             Exit Sub
         End If
-        If sizeinKbsbox.Text = "" Then
+        ' A size that is empty or no number is refused here, before it is converted below.
+        If Not IsNumeric(sizeinKbsbox.Text) Then
             MsgBox("No size entered in Kilobytes under the Program Data tab.")
             Exit Sub
         End If
@@ -107,24 +108,23 @@ Partial Public Class Paddata
 
 
         ' get file size in bytes
-        Dim filesizeK As Integer
+        Dim filesizeK As Long
         Dim FileSizeConv As String = sizeinKbsbox.Text.ToString
-        ' The only earlier check is that the text is not empty. CInt raises on text that is not a
-        ' number and rounds fractions to the nearest even whole number, so "12.5" becomes 12.
-        filesizeK = CInt(FileSizeConv)
-        ' Values above 2097151 K exceed the Integer range here and raise an OverflowException. For
-        ' example, 1500 K gives 1536000 bytes.
-        Dim filesizebytes As Integer = filesizeK * 1024
+        ' The earlier check makes the text a number. CLng rounds fractions to the nearest even
+        ' whole number, so "12.5" becomes 12.
+        filesizeK = CLng(FileSizeConv)
+        ' Long holds sizes of gigabytes and more. For example, 1500 K gives 1536000 bytes.
+        Dim filesizebytes As Long = filesizeK * 1024
         Dim strbytes As String = filesizebytes
         ' 0.0009765625 is 1/1024, which turns kilobytes into megabytes. For example, 1500 K gives
         ' 1.46484375.
         Dim filesizemb As Double = filesizeK * 0.0009765625
-        Dim strmb As String = filesizemb
+        Dim strmb As String = filesizemb.ToString(Globalization.CultureInfo.InvariantCulture)
         ' Truncates the megabyte text to two decimals rather than rounding. For 1500 K, strmb is
         ' "1.46484375", the point is at position 2, so Left keeps 4 characters and gives "1.46".
-        ' For a whole number such as 1024 K ("1"), InStr returns 0 and Left keeps two characters,
-        ' which gives "1".
-        Dim filesize As Integer = InStr(strmb, ".")
+        ' A whole number such as 102400 K ("100") is searched with a point added, so it is kept
+        ' whole.
+        Dim filesize As Integer = InStr(strmb & ".", ".")
         filesize = filesize + 2
         strmb = Strings.Left(strmb, filesize)
 
@@ -133,10 +133,10 @@ Partial Public Class Paddata
         ' extract the category name
         Dim affil As String = Catclassbox.Text.ToString
         ' Takes the text after the last colon. For "Utilities::Backup", the reversed text
-        ' "pukcaB::seitilitU" has its first colon at 7, so Right(…, 6) gives "Backup". With no
-        ' colon the length becomes -1, which Strings.Right rejects with an ArgumentException.
+        ' "pukcaB::seitilitU" has its first colon at 7, so Right(…, 6) gives "Backup". A typed
+        ' category without a colon is searched with one added, so it is taken whole.
         Dim aFilcategory As String = StrReverse(affil).ToString
-        Dim location As Integer = InStr(1, aFilcategory, ":")
+        Dim location As Integer = InStr(1, aFilcategory & ":", ":")
         location = location - 1
         Dim catExtracted As String = Strings.Right(affil.ToString, location)
 
@@ -640,7 +640,8 @@ Partial Public Class Paddata
         Dim padxml As String = padxmlfile.Text.ToString
         padxml = StrReverse(padxmlfile.Text.ToString)
 
-        Dim locatexml As Integer = InStr(padxml, "/") - 1
+        ' The file name is the text after the last "/", or the whole text when it has none.
+        Dim locatexml As Integer = InStr(padxml & "/", "/") - 1
         FilesaveDialog.FileName = Strings.Right(padxmlfile.Text.ToString, locatexml)
 
 

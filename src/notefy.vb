@@ -10,6 +10,8 @@ Public Class notefy
                 regKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("SOFTWARE\\Ixravo Pad File Creator\\Notify")
                 regKey.Close()
                 MsgBox("This warning message is disabled.", MsgBoxStyle.Information)
+            Else
+                regKey.Close()
             End If
         End If
     End Sub

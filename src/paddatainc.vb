@@ -183,8 +183,10 @@ handler:
             Return
         Else
             getfirstrecent = ""
+            testsubKey.Close()
             testsubKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Ixravo Pad File Creator\\Recent Files\\", False)
             getfirstrecent = testsubKey.GetValue("First Link", 0).ToString()
+            testsubKey.Close()
             frstl = Len(getfirstrecent.ToString)
             Dim Instringrev As Integer = InStrRev(getfirstrecent, "\")
             firstrecent = Strings.Left(getfirstrecent, Instringrev)
@@ -264,7 +266,7 @@ handler:
         fillpadxml()
         filleula()
 
-        Dim sr As New StreamReader(padtitle.Text.ToString)
+        Using sr As New StreamReader(padtitle.Text.ToString)
         Dim line = ""
 
         If afillitCheckBox.CheckState = CheckState.Unchecked Then
@@ -296,6 +298,8 @@ handler:
 
             strtrevrse = StrReverse(line.ToString)
             pageeplc = InStr(14, strtrevrse, "_") - 1
+            ' With no "_" from the 14th character from the end on, the line names no affiliate.
+            If pageeplc < 0 Then GoTo closereader
             gamelngth = Len(line.ToString)
             charlngth = gamelngth - 16
             reversee = Microsoft.VisualBasic.Strings.Right(line.ToString, pageeplc)
@@ -312,6 +316,7 @@ handler:
         End If
 closereader:
         sr.Close()
+        End Using
     End Sub
 
     Private Sub AboutToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem1.Click
@@ -331,14 +336,15 @@ closereader:
             Return
         Else
             firstrecent = ""
+            subKey.Close()
             subKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Ixravo Pad File Creator\\Recent Files\\", False)
             firstrecent = subKey.GetValue("First Link", 0).ToString()
+            subKey.Close()
             If firstrecent = "0" Then
                 Return
             ElseIf firstrecent = "" Then
                 Return
             End If
-            subKey.Close()
             padtitle.Text = ""
             padtitle.Text = firstrecent.ToString
             fillevrything()
@@ -353,14 +359,15 @@ closereader:
             Return
         Else
             secondrecent = ""
+            subKeye.Close()
             subKeye = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Ixravo Pad File Creator\\Recent Files\\", False)
             secondrecent = subKeye.GetValue("Second Link", 0).ToString()
+            subKeye.Close()
             If secondrecent = "0" Then
                 Return
             ElseIf secondrecent = "" Then
                 Return
             End If
-            subKeye.Close()
             padtitle.Text = ""
             padtitle.Text = secondrecent.ToString
             fillevrything()
@@ -375,14 +382,15 @@ closereader:
             Return
         Else
             thirdrecent = ""
+            testsubKey.Close()
             testsubKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Ixravo Pad File Creator\\Recent Files\\", False)
             thirdrecent = testsubKey.GetValue("Third Link", 0).ToString()
+            testsubKey.Close()
             If thirdrecent = "0" Then
                 Return
             ElseIf thirdrecent = "" Then
                 Return
             End If
-            testsubKey.Close()
             padtitle.Text = ""
             padtitle.Text = thirdrecent.ToString
             fillevrything()
@@ -397,14 +405,15 @@ closereader:
             Return
         Else
             fourthrecent = ""
+            subKeye.Close()
             subKeye = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Ixravo Pad File Creator\\Recent Files\\", False)
             fourthrecent = subKeye.GetValue("Fourth Link", 0).ToString()
+            subKeye.Close()
             If fourthrecent = "0" Then
                 Return
             ElseIf fourthrecent = "" Then
                 Return
             End If
-            subKeye.Close()
             padtitle.Text = ""
             padtitle.Text = fourthrecent.ToString
             fillevrything()
@@ -430,6 +439,7 @@ closereader:
         Else
             'deletes the Recent Files Registry Data
             checksubKey.DeleteSubKeyTree("Recent Files")
+            checksubKey.Close()
             ClearListToolStripMenuItem.Visible = False
         End If
 

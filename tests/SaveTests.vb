@@ -24,11 +24,16 @@ Public Class SaveTests
         Assert.Equal({"No 45 charachter description entered under 45-2000 Charachter tab"}, Save(window, path))
         window.AffilcomboBox.Text = "Affiliate"
         Assert.Equal({"No affiliate selected."}, Save(window, path))
+        window.AffilcomboBox.Text = "Kagi"
+        window.fortyfivechar.Text = "fortyfivechar 7"
+        window.sizeinKbsbox.Text = "1500 K"
+        Assert.Equal({"No size entered in Kilobytes under the Program Data tab."}, Save(window, path))
         Assert.False(IO.File.Exists(path))
     End Sub
 
     <Fact>
     Public Sub SaveWritesThePadFileWhereTheDialogSays()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
         Dim path = IO.Path.Combine(Folder, "chosen.xml")
         Dim window = Start()
         Fill(window)
@@ -49,5 +54,29 @@ Public Class SaveTests
         Assert.Equal("vendorIDbox 7", pad.SelectSingleNode("//Affiliates_Kagi_Vendor_ID").InnerText)
         Assert.Equal("prodIDbox 7", pad.SelectSingleNode("//Affiliates_Kagi_Product_ID").InnerText)
         Assert.Equal("comisnRateBox 7", pad.SelectSingleNode("//Affiliates_Kagi_Maximum_Commission_Rate").InnerText)
+
+        window.padxmlfile.Text = "tool.xml"
+        window.Catclassbox.Text = "Tools"
+        window.sizeinKbsbox.Text = "3072000"
+        Dim second = IO.Path.Combine(Folder, "second.xml")
+        Assert.EndsWith(": tool.xml", Save(window, second).Single())
+        pad.Load(second)
+        Assert.Equal("3145728000", pad.SelectSingleNode("//File_Size_Bytes").InnerText)
+        Assert.Equal("3000", pad.SelectSingleNode("//File_Size_MB").InnerText)
+        Assert.Equal("Tools", pad.SelectSingleNode("//Program_Category_Class").InnerText)
+    End Sub
+
+    <Fact>
+    Public Sub SaveOverTheFileJustOpenedReplacesIt()
+        Dim path = DataFile("sample.xml")
+        Dim window = Start()
+        Open(window, path)
+        window.paidBox.Checked = True
+        window.programnam.Text = "Renamed Tool"
+        Assert.Equal("Save PAD File: sample.xml", Save(window, path, "OK")(0))
+
+        Dim pad As New XmlDocument
+        pad.Load(path)
+        Assert.Equal("Renamed Tool", pad.SelectSingleNode("//Program_Name").InnerText)
     End Sub
 End Class

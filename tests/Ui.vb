@@ -35,7 +35,8 @@ Friend NotInheritable Class Answers
                 Dim name = box.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
                 Said.Add(box.Text & ": " & name.Text)
                 If reply IsNot Nothing Then name.Text = reply
-                buttons.First(Function(b) If(reply Is Nothing, b.Text = "Cancel", b.Text = "Open" OrElse b.Text = "Save")).PerformClick()
+                ' Clicked after this tick, so that a question the dialog asks (overwrite?) is answered too.
+                box.BeginInvoke(New Action(AddressOf buttons.First(Function(b) If(reply Is Nothing, b.Text = "Cancel", b.Text = "Open" OrElse b.Text = "Save")).PerformClick))
             End If
         Next
     End Sub
@@ -106,9 +107,9 @@ Public MustInherit Class ProgramTest
         window.languge.SetItemChecked(window.languge.Items.IndexOf("Malagasy"), True)
     End Sub
 
-    ''' <summary>Start &gt; Save File, answering the save dialog with path.</summary>
-    Friend Function Save(window As Paddata, path As String) As List(Of String)
-        Using answers As New Answers(path)
+    ''' <summary>Start &gt; Save File, answering the save dialog with path, then the forms after it with more.</summary>
+    Friend Function Save(window As Paddata, path As String, ParamArray more() As String) As List(Of String)
+        Using answers As New Answers({path}.Concat(more).ToArray())
             window.SaveFileToolStripMenuItem.PerformClick()
             Return answers.Said
         End Using
