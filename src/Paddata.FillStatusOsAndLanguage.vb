@@ -13,13 +13,13 @@ Partial Public Class Paddata
         Using xmlFile
         xmlFile.WhitespaceHandling = Xml.WhitespaceHandling.None
         xmlFile.Read()
-        Dim isproperty As String
+        Dim status As String
         Dim readinnerxml
         ' These two reads move the reader past the first two nodes before the element search
         ' starts.
         xmlFile.Read()
         ' A missing or blank element leaves this default, so the combo box selects index 0.
-        isproperty = "Alpha"
+        status = "Alpha"
         While (Not xmlFile.EOF)
             xmlFile.Read()
             If (Not xmlFile.IsStartElement) Then
@@ -27,11 +27,9 @@ Partial Public Class Paddata
             End If
 
             xmlFile.Read()
-            Dim xx
-            ' ReadToFollowing returns a Boolean, so xx only ever holds "True" or "False". When no
-            ' element is found, the reader is at EOF and ReadInnerXml returns "", which the check
-            ' below skips.
-            xx = xmlFile.ReadToFollowing("Program_Release_Status").ToString
+            ' When no element is found, the reader is at EOF and ReadInnerXml returns "", which the
+            ' check below skips.
+            xmlFile.ReadToFollowing("Program_Release_Status")
             ' An empty element such as <Program_Release_Status/> leaves the sub early, so the
             ' combo box keeps its current selection.
             If (xmlFile.IsEmptyElement) Then
@@ -42,7 +40,7 @@ Partial Public Class Paddata
                 ' the last one read is kept.
                 If (Not readinnerxml.ToString = "") And (Not readinnerxml.ToString = "True".ToString) Then
 
-                    isproperty = readinnerxml.ToString
+                    status = readinnerxml.ToString
                 End If
 
             End If
@@ -51,19 +49,19 @@ Partial Public Class Paddata
         Dim rlstattag As Integer
         ' Any text not listed below selects index 1, the same as "Beta".
         rlstattag = 1
-        If (isproperty.ToString = "Alpha") Then
+        If (status = "Alpha") Then
             rlstattag = 0
         End If
-        If (isproperty.ToString = "Beta") Then
+        If (status = "Beta") Then
             rlstattag = 1
         End If
-        If (isproperty.ToString = "Major Update") Then
+        If (status = "Major Update") Then
             rlstattag = 2
         End If
-        If (isproperty.ToString = "Minor Update") Then
+        If (status = "Minor Update") Then
             rlstattag = 3
         End If
-        If (isproperty.ToString = "New Release") Then
+        If (status = "New Release") Then
             rlstattag = 4
         End If
 
@@ -78,22 +76,21 @@ Partial Public Class Paddata
         Using xmlFile
         xmlFile.WhitespaceHandling = Xml.WhitespaceHandling.None
         xmlFile.Read()
-        Dim isproperty As String
+        Dim support As String
 
         Dim readinnerxml
         xmlFile.Read()
 
 
         ' A missing element selects index 3. Any text not matched below selects index 1.
-        isproperty = "No support"
+        support = "No support"
         While (Not xmlFile.EOF)
             xmlFile.Read()
             If (Not xmlFile.IsStartElement) Then
                 Exit While
             End If
-            Dim xx
             xmlFile.Read()
-            xx = xmlFile.ReadToFollowing("Program_Install_Support").ToString
+            xmlFile.ReadToFollowing("Program_Install_Support")
 
             If (xmlFile.IsEmptyElement) Then
                 Exit Sub
@@ -102,24 +99,24 @@ Partial Public Class Paddata
 
                 If (Not readinnerxml.ToString = "") And (Not readinnerxml.ToString = "True".ToString) Then
 
-                    isproperty = readinnerxml.ToString
+                    support = readinnerxml.ToString
                 End If
 
             End If
         End While
         Dim insptag As Integer
         insptag = 1
-        If isproperty.ToString = "Install Only" Then
+        If support = "Install Only" Then
             insptag = 0
         End If
 
-        If isproperty.ToString = "Install and Uninstall" Then
+        If support = "Install and Uninstall" Then
             insptag = 1
         End If
-        If isproperty.ToString = "Uninstall Only" Then
+        If support = "Uninstall Only" Then
             insptag = 2
         End If
-        If isproperty.ToString = "No support" Then
+        If support = "No support" Then
             insptag = 3
         End If
         ' The indexes assume the combo box items are in the order Install Only, Install and
@@ -138,13 +135,13 @@ Partial Public Class Paddata
         xmlFile.WhitespaceHandling = Xml.WhitespaceHandling.None
         xmlFile.Read()
 
-        Dim isproperty As String
+        Dim separator As String
 
         Dim readinnerxml
         xmlFile.Read()
 
 
-        isproperty = ","
+        separator = ","
         While (Not xmlFile.EOF)
             xmlFile.Read()
             If (Not xmlFile.IsStartElement) Then
@@ -153,8 +150,7 @@ Partial Public Class Paddata
 
             xmlFile.Read()
 
-            Dim xx
-            xx = xmlFile.ReadToFollowing("Program_OS_Support").ToString
+            xmlFile.ReadToFollowing("Program_OS_Support")
             If (xmlFile.IsEmptyElement) Then
                 Exit Sub
             Else
@@ -168,27 +164,23 @@ Partial Public Class Paddata
 
             End If
         End While
-        Dim oopp As String
-        oopp = currntoprsystms.Text.ToString
+        Dim systems As String
+        systems = currntoprsystms.Text
         Dim strPos As Integer
         strPos = 0
-        Dim lenn As Integer
-        Dim curposis As Integer
-        curposis = 0
+        Dim oscount As Integer
+        oscount = 0
 
         ' Counts the commas in the list. For example, "A,B,C" has 2 commas, which means three
         ' names.
-        strPos = InStr(oopp, isproperty, CompareMethod.Binary)
+        strPos = InStr(systems, separator, CompareMethod.Binary)
 
-        lenn = Len(oopp)
         While (strPos > 0)
-            curposis = curposis + 1
+            oscount = oscount + 1
 
-            strPos = InStr(strPos + 1, oopp, isproperty, CompareMethod.Binary)
+            strPos = InStr(strPos + 1, systems, separator, CompareMethod.Binary)
 
         End While
-        Dim oscount As Integer
-        oscount = curposis
         ' More than three commas matches no branch here, so no operating system is checked.
         If oscount = 0 Then
             pickoneOs()
@@ -211,69 +203,68 @@ Partial Public Class Paddata
     ''' trimmed, so "A, B" yields " B", which matches no item.
     ''' </summary>
     Public Sub pickfourOs()
-        Dim curtwoosis As String
+        Dim lastos As String
 
-        Dim curfourooo As String
-        Dim jm As Integer = 0
-        Dim ahh As String
+        Dim thirdos As String
+        Dim j As Integer = 0
+        Dim reversed As String
         ' Reversing the text turns the position of the last comma into the length of the last
-        ' name: "A,B,C,D" reversed gives "D,C,B,A", so seveto = 1 and the last name is "D".
-        ahh = StrReverse(currntoprsystms.Text.ToString)
-        Dim iah As Integer = InStr(1, (currntoprsystms.Text.ToString), ",") - 1
-        Dim tjos As String = Microsoft.VisualBasic.Left(currntoprsystms.Text.ToString, iah)
-        Dim plmm As Integer = Len(currntoprsystms.Text)
+        ' name: "A,B,C,D" reversed gives "D,C,B,A", so lastlength = 1 and the last name is "D".
+        reversed = StrReverse(currntoprsystms.Text)
+        Dim firstlength As Integer = InStr(1, (currntoprsystms.Text), ",") - 1
+        Dim firstos As String = Microsoft.VisualBasic.Left(currntoprsystms.Text, firstlength)
+        Dim restlength As Integer = Len(currntoprsystms.Text)
 
-        Dim fourooss As Integer = InStr(1, (currntoprsystms.Text.ToString), ",")
-        ' With "A,B,C,D": plmm = 7 - 2 = 5, so fullfourft = "B,C,D" and fourcurrntdd = "B".
-        plmm = plmm - fourooss
-        Dim fullfourft As String = Microsoft.VisualBasic.Right(currntoprsystms.Text.ToString, plmm)
-        Dim nnpmin As Integer = InStr(1, fullfourft, ",")
-        Dim fourcurrntdd As String = Microsoft.VisualBasic.Left(fullfourft, nnpmin - 1)
-        Dim fullfourftlength As Integer = Len(fourcurrntdd)
+        Dim firstcomma As Integer = InStr(1, (currntoprsystms.Text), ",")
+        ' With "A,B,C,D": restlength = 7 - 2 = 5, so afterfirst = "B,C,D" and secondos = "B".
+        restlength = restlength - firstcomma
+        Dim afterfirst As String = Microsoft.VisualBasic.Right(currntoprsystms.Text, restlength)
+        Dim secondcomma As Integer = InStr(1, afterfirst, ",")
+        Dim secondos As String = Microsoft.VisualBasic.Left(afterfirst, secondcomma - 1)
 
-        Dim pll As Integer = InStr(1, fullfourft.ToString, ",") - 1
-        Dim prlsoo As String
+        Dim secondlength As Integer = InStr(1, afterfirst, ",") - 1
+        Dim aftersecond As String
 
-        ' plmm = 5 - 1 - 1 = 3, so prlsoo = "C,D" and curfourooo = "C".
-        plmm = plmm - pll - 1
-        prlsoo = Microsoft.VisualBasic.Right(fullfourft.ToString, plmm)
-        Dim iahb As Integer = InStr(1, prlsoo, ",") - 1
-
-
-        curfourooo = Microsoft.VisualBasic.Left(prlsoo, iahb)
+        ' restlength = 5 - 1 - 1 = 3, so aftersecond = "C,D" and thirdos = "C".
+        restlength = restlength - secondlength - 1
+        aftersecond = Microsoft.VisualBasic.Right(afterfirst, restlength)
+        Dim thirdlength As Integer = InStr(1, aftersecond, ",") - 1
 
 
-        Dim arlstt As Integer
+        thirdos = Microsoft.VisualBasic.Left(aftersecond, thirdlength)
+
+
+        Dim i As Integer
         ' These loops only set checks and never clear any, so items checked earlier stay checked.
-        For arlstt = 0 To opersyschks.Items.Count - 1
-            If (opersyschks.Items.Item(arlstt).ToString = tjos.ToString) Then
-                opersyschks.SetItemChecked(arlstt, True)
+        For i = 0 To opersyschks.Items.Count - 1
+            If (opersyschks.Items.Item(i).ToString = firstos) Then
+                opersyschks.SetItemChecked(i, True)
 
                 Exit For
             End If
         Next
-        Dim seveto As Integer = InStr(1, ahh.ToString, ",") - 1
-        curtwoosis = Microsoft.VisualBasic.Right(currntoprsystms.Text.ToString, seveto)
-        For jm = 0 To opersyschks.Items.Count - 1
-            If (opersyschks.Items.Item(jm).ToString = curtwoosis.ToString) Then
-                opersyschks.SetItemChecked(jm, True)
+        Dim lastlength As Integer = InStr(1, reversed, ",") - 1
+        lastos = Microsoft.VisualBasic.Right(currntoprsystms.Text, lastlength)
+        For j = 0 To opersyschks.Items.Count - 1
+            If (opersyschks.Items.Item(j).ToString = lastos) Then
+                opersyschks.SetItemChecked(j, True)
 
                 Exit For
             End If
         Next
 
-        Dim lmnlla As Integer
-        For lmnlla = 0 To opersyschks.Items.Count - 1
-            If (opersyschks.Items.Item(lmnlla).ToString = fourcurrntdd.ToString) Then
-                opersyschks.SetItemChecked(lmnlla, True)
+        Dim k As Integer
+        For k = 0 To opersyschks.Items.Count - 1
+            If (opersyschks.Items.Item(k).ToString = secondos) Then
+                opersyschks.SetItemChecked(k, True)
 
                 Exit For
             End If
         Next
-        Dim lmnlla_b As Integer
-        For lmnlla_b = 0 To opersyschks.Items.Count - 1
-            If (opersyschks.Items.Item(lmnlla_b).ToString = curfourooo.ToString) Then
-                opersyschks.SetItemChecked(lmnlla_b, True)
+        Dim l As Integer
+        For l = 0 To opersyschks.Items.Count - 1
+            If (opersyschks.Items.Item(l).ToString = thirdos) Then
+                opersyschks.SetItemChecked(l, True)
                 Exit Sub
             End If
         Next
@@ -284,43 +275,43 @@ Partial Public Class Paddata
     ''' </summary>
     Public Sub pickthreeOs()
 
-        Dim os, seventwoft As String
-        Dim kk As Integer = 0
-        Dim hmpp As String
-        hmpp = StrReverse(currntoprsystms.Text.ToString)
-        Dim zexd As Integer = InStr(1, (currntoprsystms.Text.ToString), ",") - 1
-        Dim tjos As String = Microsoft.VisualBasic.Left(currntoprsystms.Text.ToString, zexd)
-        Dim nmll As Integer = Len(currntoprsystms.Text)
+        Dim lastos, secondos As String
+        Dim i As Integer = 0
+        Dim reversed As String
+        reversed = StrReverse(currntoprsystms.Text)
+        Dim firstlength As Integer = InStr(1, (currntoprsystms.Text), ",") - 1
+        Dim firstos As String = Microsoft.VisualBasic.Left(currntoprsystms.Text, firstlength)
+        Dim restlength As Integer = Len(currntoprsystms.Text)
 
-        Dim plzz As Integer = InStr(1, (currntoprsystms.Text.ToString), ",")
-        nmll = nmll - plzz
-        Dim mnlop As String
-        mnlop = Microsoft.VisualBasic.Right(currntoprsystms.Text.ToString, nmll)
-        Dim xnnn As Integer = InStr(1, mnlop, ",") - 1
-        seventwoft = Microsoft.VisualBasic.Left(mnlop, xnnn)
-        For kk = 0 To opersyschks.Items.Count - 1
+        Dim firstcomma As Integer = InStr(1, (currntoprsystms.Text), ",")
+        restlength = restlength - firstcomma
+        Dim afterfirst As String
+        afterfirst = Microsoft.VisualBasic.Right(currntoprsystms.Text, restlength)
+        Dim secondlength As Integer = InStr(1, afterfirst, ",") - 1
+        secondos = Microsoft.VisualBasic.Left(afterfirst, secondlength)
+        For i = 0 To opersyschks.Items.Count - 1
 
-            If (opersyschks.Items.Item(kk).ToString = tjos.ToString) Then
-                opersyschks.SetItemChecked(kk, True)
+            If (opersyschks.Items.Item(i).ToString = firstos) Then
+                opersyschks.SetItemChecked(i, True)
                 Exit For
 
             End If
         Next
-        Dim iahb As Integer = InStr(1, hmpp.ToString, ",") - 1
-        os = Microsoft.VisualBasic.Right(currntoprsystms.Text.ToString, iahb)
+        Dim lastlength As Integer = InStr(1, reversed, ",") - 1
+        lastos = Microsoft.VisualBasic.Right(currntoprsystms.Text, lastlength)
 
-        For kk = 0 To opersyschks.Items.Count - 1
+        For i = 0 To opersyschks.Items.Count - 1
 
-            If (opersyschks.Items.Item(kk).ToString = os.ToString) Then
-                opersyschks.SetItemChecked(kk, True)
+            If (opersyschks.Items.Item(i).ToString = lastos) Then
+                opersyschks.SetItemChecked(i, True)
                 Exit For
 
             End If
         Next
-        For kk = 0 To opersyschks.Items.Count - 1
+        For i = 0 To opersyschks.Items.Count - 1
 
-            If (opersyschks.Items.Item(kk).ToString = seventwoft.ToString) Then
-                opersyschks.SetItemChecked(kk, True)
+            If (opersyschks.Items.Item(i).ToString = secondos) Then
+                opersyschks.SetItemChecked(i, True)
                 Exit Sub
             End If
         Next
@@ -331,23 +322,23 @@ Partial Public Class Paddata
     ''' </summary>
     Public Sub picktwoOs()
 
-        Dim cruntos As String
-        Dim jm As Integer = 0
-        Dim ahh, gkf As String
-        Dim iah As Integer = InStr(1, (currntoprsystms.Text.ToString), ",") - 1
-        cruntos = Microsoft.VisualBasic.Left(currntoprsystms.Text.ToString, iah)
-        For jm = 0 To opersyschks.Items.Count - 1
-            If opersyschks.Items.Item(jm).ToString = cruntos.ToString Then
-                opersyschks.SetItemChecked(jm, True)
+        Dim firstos As String
+        Dim i As Integer = 0
+        Dim reversed, lastos As String
+        Dim firstlength As Integer = InStr(1, (currntoprsystms.Text), ",") - 1
+        firstos = Microsoft.VisualBasic.Left(currntoprsystms.Text, firstlength)
+        For i = 0 To opersyschks.Items.Count - 1
+            If opersyschks.Items.Item(i).ToString = firstos Then
+                opersyschks.SetItemChecked(i, True)
                 Exit For
             End If
         Next
-        ahh = StrReverse(currntoprsystms.Text.ToString)
-        Dim cah As Integer = InStr(1, (ahh.ToString), ",") - 1
-        gkf = Microsoft.VisualBasic.Right(currntoprsystms.Text.ToString, cah)
-        For jm = 0 To opersyschks.Items.Count - 1
-            If opersyschks.Items.Item(jm).ToString = gkf.ToString Then
-                opersyschks.SetItemChecked(jm, True)
+        reversed = StrReverse(currntoprsystms.Text)
+        Dim lastlength As Integer = InStr(1, (reversed), ",") - 1
+        lastos = Microsoft.VisualBasic.Right(currntoprsystms.Text, lastlength)
+        For i = 0 To opersyschks.Items.Count - 1
+            If opersyschks.Items.Item(i).ToString = lastos Then
+                opersyschks.SetItemChecked(i, True)
                 Exit Sub
             End If
         Next
@@ -357,10 +348,10 @@ Partial Public Class Paddata
     ''' Compares the whole text, so it is used only when the list has no comma.
     ''' </summary>
     Public Sub pickoneOs()
-        Dim jm As Integer = 0
-        For jm = 0 To opersyschks.Items.Count - 1
-            If (opersyschks.Items.Item(jm).ToString = currntoprsystms.Text.ToString) Then
-                opersyschks.SetItemChecked(jm, True)
+        Dim i As Integer = 0
+        For i = 0 To opersyschks.Items.Count - 1
+            If (opersyschks.Items.Item(i).ToString = currntoprsystms.Text) Then
+                opersyschks.SetItemChecked(i, True)
                 Exit Sub
 
             End If
@@ -378,13 +369,11 @@ Partial Public Class Paddata
         Using xmlFile
         xmlFile.WhitespaceHandling = Xml.WhitespaceHandling.None
         xmlFile.Read()
-        Dim isproperty As String
 
         Dim readinnerxml
         xmlFile.Read()
 
 
-        isproperty = ","
         While (Not xmlFile.EOF)
             xmlFile.Read()
 
@@ -393,8 +382,7 @@ Partial Public Class Paddata
             End If
 
             xmlFile.Read()
-            Dim xx
-            xx = xmlFile.ReadToFollowing("Program_Language").ToString
+            xmlFile.ReadToFollowing("Program_Language")
 
             If (xmlFile.IsEmptyElement) Then
                 Exit Sub
@@ -441,8 +429,7 @@ Partial Public Class Paddata
             End If
 
             xmlFile.Read()
-            Dim xx
-            xx = xmlFile.ReadToFollowing("Program_Cost_Other").ToString
+            xmlFile.ReadToFollowing("Program_Cost_Other")
 
             If (xmlFile.IsEmptyElement) Then
                 Exit Sub
