@@ -68,31 +68,31 @@ Partial Public Class Paddata
     ''' the file is parsed again for each field.
     ''' </summary>
     Public Sub fillcompanynme()
-        Dim pos As Object
-        Using gide As Object = New XmlTextReader(padtitle.Text.ToString)
-        With gide
+        Dim value As String
+        Using reader As Object = New XmlTextReader(padtitle.Text)
+        With reader
             .WhitespaceHandling = WhitespaceHandling.None
             .XmlResolver = Nothing
             .Read()
             .Read()
         End With
 
-        Do While Not gide.EOF
-            gide.Read()
-            If Not gide.IsStartElement Then
+        Do While Not reader.EOF
+            reader.Read()
+            If Not reader.IsStartElement Then
                 Exit Sub
             End If
-            gide.Read()
-            gide.ReadToFollowing("Company_Name").ToString()
+            reader.Read()
+            reader.ReadToFollowing("Company_Name")
             ' A self-closing tag such as <Company_Name/> ends the method and leaves the box
             ' unchanged.
-            If gide.IsEmptyElement Then Exit Sub
+            If reader.IsEmptyElement Then Exit Sub
             ' The inner XML keeps "&" as "&amp;" and so on, so it is decoded before it is shown.
-            pos = Net.WebUtility.HtmlDecode(gide.ReadInnerXml())
+            value = Net.WebUtility.HtmlDecode(reader.ReadInnerXml())
             ' The box is overwritten only by a value that is non-empty and not the literal "True".
             ' A missing tag gives "", so earlier text stays.
-            If Not pos.ToString() = "" And Not pos.ToString = "True".ToString Then
-                companee.Text = pos.ToString()
+            If Not value = "" And Not value = "True" Then
+                companee.Text = value
             End If
         Loop
         End Using
@@ -237,30 +237,30 @@ finised:
     ''' Sets the expiry radio buttons from Has_Expire_Info.
     ''' </summary>
     Public Sub fillradio()
-        Dim pos As Object
-        Using gide As Object = New XmlTextReader(padtitle.Text.ToString)
-        With gide
+        Dim value As String
+        Using reader As Object = New XmlTextReader(padtitle.Text)
+        With reader
             .WhitespaceHandling = WhitespaceHandling.None
             .XmlResolver = Nothing
             .Read()
             .Read()
         End With
 
-        Do While Not gide.EOF
-            gide.Read()
-            If Not gide.IsStartElement Then
+        Do While Not reader.EOF
+            reader.Read()
+            If Not reader.IsStartElement Then
                 Exit Sub
             End If
-            gide.Read()
-            gide.ReadToFollowing("Has_Expire_Info").ToString()
-            If gide.IsEmptyElement Then Exit Sub
-            pos = Net.WebUtility.HtmlDecode(gide.ReadInnerXml())
+            reader.Read()
+            reader.ReadToFollowing("Has_Expire_Info")
+            If reader.IsEmptyElement Then Exit Sub
+            value = Net.WebUtility.HtmlDecode(reader.ReadInnerXml())
             ' Only the exact, case-sensitive values "Y" and "N" select a button. Any other value
             ' leaves both buttons as they were.
-            If Not pos.ToString() = "" And pos.ToString = "Y".ToString Then
+            If Not value = "" And value = "Y" Then
                 yup.Checked = True
             End If
-            If Not pos.ToString() = "" And pos.ToString = "N".ToString Then
+            If Not value = "" And value = "N" Then
                 nope.Checked = True
             End If
         Loop
@@ -269,26 +269,26 @@ finised:
     End Sub
 
     Public Sub fillexpbasdon()
-        Dim pos As Object
-        Using gide As Object = New XmlTextReader(padtitle.Text.ToString)
-        With gide
+        Dim value As String
+        Using reader As Object = New XmlTextReader(padtitle.Text)
+        With reader
             .WhitespaceHandling = WhitespaceHandling.None
             .XmlResolver = Nothing
             .Read()
             .Read()
         End With
 
-        Do While Not gide.EOF
-            gide.Read()
-            If Not gide.IsStartElement Then
+        Do While Not reader.EOF
+            reader.Read()
+            If Not reader.IsStartElement Then
                 Exit Sub
             End If
-            gide.Read()
-            gide.ReadToFollowing("Expire_Based_On").ToString()
-            If gide.IsEmptyElement Then Exit Sub
-            pos = Net.WebUtility.HtmlDecode(gide.ReadInnerXml())
-            If Not pos.ToString() = "" And Not pos.ToString = "True".ToString Then
-                expireswth.Text = pos.ToString()
+            reader.Read()
+            reader.ReadToFollowing("Expire_Based_On")
+            If reader.IsEmptyElement Then Exit Sub
+            value = Net.WebUtility.HtmlDecode(reader.ReadInnerXml())
+            If Not value = "" And Not value = "True" Then
+                expireswth.Text = value
             End If
         Loop
         End Using
@@ -296,26 +296,26 @@ finised:
     End Sub
 
     Public Sub filleula()
-        Dim pos As Object
-        Using gide As Object = New XmlTextReader(padtitle.Text.ToString)
-        With gide
+        Dim value As String
+        Using reader As Object = New XmlTextReader(padtitle.Text)
+        With reader
             .WhitespaceHandling = WhitespaceHandling.None
             .XmlResolver = Nothing
             .Read()
             .Read()
         End With
 
-        Do While Not gide.EOF
-            gide.Read()
-            If Not gide.IsStartElement Then
+        Do While Not reader.EOF
+            reader.Read()
+            If Not reader.IsStartElement Then
                 Exit Sub
             End If
-            gide.Read()
-            gide.ReadToFollowing("EULA").ToString()
-            If gide.IsEmptyElement Then Exit Sub
-            pos = Net.WebUtility.HtmlDecode(gide.ReadInnerXml())
-            If Not pos.ToString() = "" And Not pos.ToString = "True".ToString Then
-                eulaagree.Text = pos.ToString()
+            reader.Read()
+            reader.ReadToFollowing("EULA")
+            If reader.IsEmptyElement Then Exit Sub
+            value = Net.WebUtility.HtmlDecode(reader.ReadInnerXml())
+            If Not value = "" And Not value = "True" Then
+                eulaagree.Text = value
             End If
         Loop
         End Using
@@ -323,26 +323,26 @@ finised:
     End Sub
 
     Public Sub filldistperm()
-        Dim pos As Object
-        Using gide As Object = New XmlTextReader(padtitle.Text.ToString)
-        With gide
+        Dim value As String
+        Using reader As Object = New XmlTextReader(padtitle.Text)
+        With reader
             .WhitespaceHandling = WhitespaceHandling.None
             .XmlResolver = Nothing
             .Read()
             .Read()
         End With
 
-        Do While Not gide.EOF
-            gide.Read()
-            If Not gide.IsStartElement Then
+        Do While Not reader.EOF
+            reader.Read()
+            If Not reader.IsStartElement Then
                 Exit Sub
             End If
-            gide.Read()
-            gide.ReadToFollowing("Distribution_Permissions").ToString()
-            If gide.IsEmptyElement Then Exit Sub
-            pos = Net.WebUtility.HtmlDecode(gide.ReadInnerXml())
-            If Not pos.ToString() = "" And Not pos.ToString = "True".ToString Then
-                distperm.Text = pos.ToString()
+            reader.Read()
+            reader.ReadToFollowing("Distribution_Permissions")
+            If reader.IsEmptyElement Then Exit Sub
+            value = Net.WebUtility.HtmlDecode(reader.ReadInnerXml())
+            If Not value = "" And Not value = "True" Then
+                distperm.Text = value
             End If
         Loop
         End Using
@@ -350,26 +350,26 @@ finised:
     End Sub
 
     Public Sub filladtnldwn()
-        Dim pos As Object
-        Using gide As Object = New XmlTextReader(padtitle.Text.ToString)
-        With gide
+        Dim value As String
+        Using reader As Object = New XmlTextReader(padtitle.Text)
+        With reader
             .WhitespaceHandling = WhitespaceHandling.None
             .XmlResolver = Nothing
             .Read()
             .Read()
         End With
 
-        Do While Not gide.EOF
-            gide.Read()
-            If Not gide.IsStartElement Then
+        Do While Not reader.EOF
+            reader.Read()
+            If Not reader.IsStartElement Then
                 Exit Sub
             End If
-            gide.Read()
-            gide.ReadToFollowing("Additional_Download_URL_1").ToString()
-            If gide.IsEmptyElement Then Exit Sub
-            pos = Net.WebUtility.HtmlDecode(gide.ReadInnerXml())
-            If Not pos.ToString() = "" And Not pos.ToString = "True".ToString Then
-                additionalone.Text = pos.ToString()
+            reader.Read()
+            reader.ReadToFollowing("Additional_Download_URL_1")
+            If reader.IsEmptyElement Then Exit Sub
+            value = Net.WebUtility.HtmlDecode(reader.ReadInnerXml())
+            If Not value = "" And Not value = "True" Then
+                additionalone.Text = value
             End If
         Loop
         End Using
@@ -377,26 +377,26 @@ finised:
     End Sub
 
     Public Sub fillscndrydwn()
-        Dim pos As Object
-        Using gide As Object = New XmlTextReader(padtitle.Text.ToString)
-        With gide
+        Dim value As String
+        Using reader As Object = New XmlTextReader(padtitle.Text)
+        With reader
             .WhitespaceHandling = WhitespaceHandling.None
             .XmlResolver = Nothing
             .Read()
             .Read()
         End With
 
-        Do While Not gide.EOF
-            gide.Read()
-            If Not gide.IsStartElement Then
+        Do While Not reader.EOF
+            reader.Read()
+            If Not reader.IsStartElement Then
                 Exit Sub
             End If
-            gide.Read()
-            gide.ReadToFollowing("Secondary_Download_URL").ToString()
-            If gide.IsEmptyElement Then Exit Sub
-            pos = Net.WebUtility.HtmlDecode(gide.ReadInnerXml())
-            If Not pos.ToString() = "" And Not pos.ToString = "True".ToString Then
-                secondarydown.Text = pos.ToString()
+            reader.Read()
+            reader.ReadToFollowing("Secondary_Download_URL")
+            If reader.IsEmptyElement Then Exit Sub
+            value = Net.WebUtility.HtmlDecode(reader.ReadInnerXml())
+            If Not value = "" And Not value = "True" Then
+                secondarydown.Text = value
             End If
         Loop
         End Using
