@@ -13,7 +13,7 @@ Partial Public Class Paddata
     ''' </summary>
     Public Sub testmaker()
         Dim ter As Boolean
-        Using ans As Object = New XmlTextReader(padtitle.Text.ToString)
+        Using ans As Object = New XmlTextReader(padtitle.Text)
         With ans
             .WhitespaceHandling = WhitespaceHandling.None
             ' With no resolver, the reader does not fetch external DTDs or entities named in the

@@ -9,7 +9,7 @@ Partial Public Class Paddata
     ''' </summary>
     Public Sub fillproductrid()
         ' Declared as Object, so every reader call below is late bound and resolved at run time.
-        Using XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
+        Using XmlTxtRdr As Object = New XmlTextReader(padtitle.Text)
         ' With no resolver, external DTDs and entities named in the file are not fetched.
         XmlTxtRdr.XmlResolver = Nothing
 
@@ -20,8 +20,7 @@ Partial Public Class Paddata
         XmlTxtRdr.Read()
         XmlTxtRdr.Read()
 
-        'Get personid since to get output from each product node, otherwise finds next value at same level
-        Dim prdschr As String = "Affiliates".ToString & "_" & theaffbox.Text.ToString & "_Product_" & "ID".ToString
+        Dim elementname As String = "Affiliates_" & theaffbox.Text & "_Product_ID"
 
         ' With theaffbox "Foo" the searched name is "Affiliates_Foo_Product_ID"; element names are
         ' case-sensitive.
@@ -34,11 +33,11 @@ Partial Public Class Paddata
                 Exit While
             End If
 
-            'Search for start element/node named prdschr 
+            'Search for start element/node named elementname 
             XmlTxtRdr.Read()
             ' ReadToFollowing searches forward through the whole rest of the document, not only
             ' children; its Boolean result is discarded.
-            XmlTxtRdr.ReadToFollowing(prdschr).ToString()
+            XmlTxtRdr.ReadToFollowing(elementname)
 
             'Just in case has no data
             If XmlTxtRdr.IsEmptyElement Then
@@ -48,21 +47,21 @@ Partial Public Class Paddata
             End If
 
             'get all or part of document contents and makes it into a string
-            Dim xx1 As Object = Net.WebUtility.HtmlDecode(XmlTxtRdr.ReadInnerXml)
+            Dim value As String = Net.WebUtility.HtmlDecode(XmlTxtRdr.ReadInnerXml)
 
             'check for contents to prodIDbox
             'use empty string or qoute as datatype string
-            If xx1.ToString <> "" And xx1.ToString <> "True".ToString() Then
+            If value <> "" And value <> "True" Then
                 ' ReadInnerXml returns raw markup, which HtmlDecode turns back into text, so
                 ' "A &amp; B" becomes "A & B"; nested tags are copied as text.
-                prodIDbox.Text = xx1.ToString
+                prodIDbox.Text = value
             End If
         End While
         End Using
     End Sub
 
     Public Sub fillvendrid()
-        Using XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
+        Using XmlTxtRdr As Object = New XmlTextReader(padtitle.Text)
         XmlTxtRdr.XmlResolver = Nothing
 
         'Don't create nodes for whitespace
@@ -70,8 +69,7 @@ Partial Public Class Paddata
         XmlTxtRdr.Read()
         XmlTxtRdr.Read()
 
-        'Get personid since to get output from each item node, otherwise finds next value at same level
-        Dim prdschr As String = "Affiliates".ToString & "_" & theaffbox.Text.ToString & "_Vendor_" & "ID".ToString
+        Dim elementname As String = "Affiliates_" & theaffbox.Text & "_Vendor_ID"
 
         While Not XmlTxtRdr.EOF
             XmlTxtRdr.Read()
@@ -80,9 +78,9 @@ Partial Public Class Paddata
                 Exit While
             End If
 
-            'Search for start element/node named prdschr 
+            'Search for start element/node named elementname 
             XmlTxtRdr.Read()
-            XmlTxtRdr.ReadToFollowing(prdschr).ToString()
+            XmlTxtRdr.ReadToFollowing(elementname)
 
             'Just in case has no data
             If XmlTxtRdr.IsEmptyElement Or XmlTxtRdr.EOF Then
@@ -90,12 +88,12 @@ Partial Public Class Paddata
             End If
 
             'single element/node, made into a string
-            Dim xx1 As Object = XmlTxtRdr.ReadElementString(prdschr).ToString
+            Dim value As String = XmlTxtRdr.ReadElementString(elementname)
 
             ' ReadElementString decodes entities, so "A &amp; B" becomes "A & B", and it throws
             ' XmlException if the element holds child elements.
-            If xx1.ToString <> "" And xx1.ToString <> "True".ToString() Then
-                vendorIDbox.Text = xx1.ToString
+            If value <> "" And value <> "True" Then
+                vendorIDbox.Text = value
 
             End If
         End While
@@ -103,7 +101,7 @@ Partial Public Class Paddata
     End Sub
 
     Public Sub fillaffordpage()
-        Using XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
+        Using XmlTxtRdr As Object = New XmlTextReader(padtitle.Text)
         XmlTxtRdr.XmlResolver = Nothing
 
         'Don't create nodes for whitespace
@@ -111,8 +109,7 @@ Partial Public Class Paddata
         XmlTxtRdr.Read()
         XmlTxtRdr.Read()
 
-        'Get personid since to get output from each item node, otherwise finds next value at same level
-        Dim prdschr As String = "Affiliates".ToString & "_" & theaffbox.Text.ToString & "_Order_" & "Page".ToString
+        Dim elementname As String = "Affiliates_" & theaffbox.Text & "_Order_Page"
 
         While Not XmlTxtRdr.EOF
             XmlTxtRdr.Read()
@@ -121,9 +118,9 @@ Partial Public Class Paddata
                 Exit While
             End If
 
-            'Search for start element/node named prdschr 
+            'Search for start element/node named elementname 
             XmlTxtRdr.Read()
-            XmlTxtRdr.ReadToFollowing(prdschr).ToString()
+            XmlTxtRdr.ReadToFollowing(elementname)
 
             'Just in case has no data
             If XmlTxtRdr.IsEmptyElement Or XmlTxtRdr.EOF Then
@@ -131,10 +128,10 @@ Partial Public Class Paddata
             End If
 
             'single element/node, made into a string
-            Dim xx1 As Object = XmlTxtRdr.ReadElementString(prdschr).ToString
+            Dim value As String = XmlTxtRdr.ReadElementString(elementname)
 
-            If xx1.ToString <> "" And xx1.ToString <> "True".ToString() Then
-                afillorderBox.Text = xx1.ToString
+            If value <> "" And value <> "True" Then
+                afillorderBox.Text = value
             End If
         End While
         End Using
@@ -143,7 +140,7 @@ Partial Public Class Paddata
 
     Public Sub fillcomrate()
 
-        Using XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
+        Using XmlTxtRdr As Object = New XmlTextReader(padtitle.Text)
         XmlTxtRdr.XmlResolver = Nothing
 
         'Don't create nodes for whitespace
@@ -153,7 +150,7 @@ Partial Public Class Paddata
 
         ' With theaffbox "Foo" this searches "Affiliates_Foo_Maximum_Commission_Rate"; the rate is
         ' copied as text and not parsed as a number.
-        Dim prdschr As String = "Affiliates".ToString & "_" & theaffbox.Text.ToString & "_Maximum_Commission_" & "Rate".ToString
+        Dim elementname As String = "Affiliates_" & theaffbox.Text & "_Maximum_Commission_Rate"
 
         While Not XmlTxtRdr.EOF
             XmlTxtRdr.Read()
@@ -164,7 +161,7 @@ Partial Public Class Paddata
 
 
             XmlTxtRdr.Read()
-            XmlTxtRdr.ReadToFollowing(prdschr).ToString()
+            XmlTxtRdr.ReadToFollowing(elementname)
 
             'Just in case has no data
             If XmlTxtRdr.IsEmptyElement Then
@@ -173,12 +170,12 @@ Partial Public Class Paddata
 
 
             'get all or part of document contents and makes it into a string
-            Dim xx1 As Object = Net.WebUtility.HtmlDecode(XmlTxtRdr.ReadInnerXml)
+            Dim value As String = Net.WebUtility.HtmlDecode(XmlTxtRdr.ReadInnerXml)
 
             'check for contents to comisnRateBox
             'use empty string or qoute as datatype string
-            If xx1.ToString <> "" And xx1.ToString <> "True".ToString() Then
-                comisnRateBox.Text = xx1.ToString
+            If value <> "" And value <> "True" Then
+                comisnRateBox.Text = value
             End If
         End While
         XmlTxtRdr.close()
@@ -203,7 +200,7 @@ Partial Public Class Paddata
 
     End Sub
     Sub fillaffchckbox()
-        Using XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
+        Using XmlTxtRdr As Object = New XmlTextReader(padtitle.Text)
         XmlTxtRdr.XmlResolver = Nothing
 
 
@@ -221,7 +218,7 @@ Partial Public Class Paddata
 
             'Search for start element/node named Affiliates_FORM
             XmlTxtRdr.Read()
-            XmlTxtRdr.ReadToFollowing("Affiliates_FORM").ToString()
+            XmlTxtRdr.ReadToFollowing("Affiliates_FORM")
 
             'Just in case has no data
             If XmlTxtRdr.IsEmptyElement Then
@@ -229,11 +226,11 @@ Partial Public Class Paddata
             End If
 
             'get all or part of document contents and makes it into a string
-            Dim xx1 As Object = Net.WebUtility.HtmlDecode(XmlTxtRdr.ReadInnerXml)
+            Dim value As String = Net.WebUtility.HtmlDecode(XmlTxtRdr.ReadInnerXml)
 
             ' Only an exact "Y" checks the box; "y" or "N" leave it as it is, and nothing here
             ' ever unchecks it.
-            If xx1.ToString <> "" And xx1.ToString <> "True".ToString() And xx1.ToString = "Y" Then
+            If value <> "" And value <> "True" And value = "Y" Then
                 afillitCheckBox.CheckState = CheckState.Checked
             End If
         End While
@@ -241,7 +238,7 @@ Partial Public Class Paddata
     End Sub
 
     Sub fillfrthdwnld()
-        Using XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
+        Using XmlTxtRdr As Object = New XmlTextReader(padtitle.Text)
         XmlTxtRdr.XmlResolver = Nothing
 
         'Don't create nodes for whitespace
@@ -258,7 +255,7 @@ Partial Public Class Paddata
 
             'Search for start element/node named Additional_Download_URL_2
             XmlTxtRdr.Read()
-            XmlTxtRdr.ReadToFollowing("Additional_Download_URL_2").ToString()
+            XmlTxtRdr.ReadToFollowing("Additional_Download_URL_2")
 
             'Just in case has no data
             If XmlTxtRdr.IsEmptyElement Then
@@ -266,16 +263,16 @@ Partial Public Class Paddata
             End If
 
             'get all or part of document contents and makes it into a string
-            Dim xx1 As Object = Net.WebUtility.HtmlDecode(XmlTxtRdr.ReadInnerXml)
+            Dim value As String = Net.WebUtility.HtmlDecode(XmlTxtRdr.ReadInnerXml)
 
-            If xx1.ToString <> "" And xx1.ToString <> "True".ToString() Then
-                additionaltwo.Text = xx1.ToString
+            If value <> "" And value <> "True" Then
+                additionaltwo.Text = value
             End If
         End While
         End Using
     End Sub
     Sub fillprmrydwnld()
-        Using XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
+        Using XmlTxtRdr As Object = New XmlTextReader(padtitle.Text)
         XmlTxtRdr.XmlResolver = Nothing
 
         'Don't create nodes for whitespace
@@ -292,7 +289,7 @@ Partial Public Class Paddata
 
             'Search for start element/node named Primary_Download_URL
             XmlTxtRdr.Read()
-            XmlTxtRdr.ReadToFollowing("Primary_Download_URL").ToString()
+            XmlTxtRdr.ReadToFollowing("Primary_Download_URL")
 
             'Just in case has no data
             If XmlTxtRdr.IsEmptyElement Then
@@ -300,17 +297,17 @@ Partial Public Class Paddata
             End If
 
             'get all or part of document contents and makes it into a string
-            Dim xx1 As Object = Net.WebUtility.HtmlDecode(XmlTxtRdr.ReadInnerXml)
+            Dim value As String = Net.WebUtility.HtmlDecode(XmlTxtRdr.ReadInnerXml)
 
-            If xx1.ToString <> "" And xx1.ToString <> "True".ToString() Then
-                primarydown.Text = xx1.ToString
+            If value <> "" And value <> "True" Then
+                primarydown.Text = value
             End If
         End While
         End Using
     End Sub
 
     Sub fillscrnshot()
-        Using XmlTxtRdr As Object = New XmlTextReader(padtitle.Text.ToString)
+        Using XmlTxtRdr As Object = New XmlTextReader(padtitle.Text)
         XmlTxtRdr.XmlResolver = Nothing
 
         'Don't create nodes for whitespace
@@ -327,7 +324,7 @@ Partial Public Class Paddata
 
             'Search for start element/node named Application_Screenshot_URL
             XmlTxtRdr.Read()
-            XmlTxtRdr.ReadToFollowing("Application_Screenshot_URL").ToString()
+            XmlTxtRdr.ReadToFollowing("Application_Screenshot_URL")
 
             'Just in case has no data
             If XmlTxtRdr.IsEmptyElement Then
@@ -335,10 +332,10 @@ Partial Public Class Paddata
             End If
 
             'get all or part of document contents and makes it into a string
-            Dim xx1 As Object = Net.WebUtility.HtmlDecode(XmlTxtRdr.ReadInnerXml)
+            Dim value As String = Net.WebUtility.HtmlDecode(XmlTxtRdr.ReadInnerXml)
 
-            If xx1.ToString <> "" And xx1.ToString <> "True".ToString() Then
-                screeenshot.Text = xx1.ToString
+            If value <> "" And value <> "True" Then
+                screeenshot.Text = value
             End If
         End While
         End Using
