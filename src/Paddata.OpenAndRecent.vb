@@ -26,14 +26,14 @@ Partial Public Class Paddata
             End If
             dataReader.Read()
             ' ReadToFollowing returns a Boolean, so this string is only "True" or "False".
-            Dim nameset As String = dataReader.ReadToFollowing("File_Size_Bytes").ToString
+            dataReader.ReadToFollowing("File_Size_Bytes")
             If dataReader.IsEmptyElement Then
                 Exit Sub
             End If
-            Dim bytesby = Net.WebUtility.HtmlDecode(dataReader.ReadInnerXml)
+            Dim value = Net.WebUtility.HtmlDecode(dataReader.ReadInnerXml)
             ' An empty result or the literal text "True" leaves bytesBox unchanged.
-            If bytesby.ToString <> "" And bytesby.ToString <> "True".ToString Then
-                bytesBox.Text = bytesby.ToString
+            If value <> "" And value <> "True" Then
+                bytesBox.Text = value
             End If
 
         End While
@@ -56,13 +56,13 @@ Partial Public Class Paddata
                 Exit Sub
             End If
             dataReader.Read()
-            Dim namekset As String = dataReader.ReadToFollowing("File_Size_K").ToString
+            dataReader.ReadToFollowing("File_Size_K")
             If dataReader.IsEmptyElement Then
                 Exit Sub
             End If
-            Dim bytesinKbs = Net.WebUtility.HtmlDecode(dataReader.ReadInnerXml)
-            If bytesinKbs.ToString <> "" And bytesinKbs.ToString <> "True".ToString Then
-                sizeinKbsbox.Text = bytesinKbs.ToString
+            Dim value = Net.WebUtility.HtmlDecode(dataReader.ReadInnerXml)
+            If value <> "" And value <> "True" Then
+                sizeinKbsbox.Text = value
             End If
         End While
         End Using
@@ -81,7 +81,6 @@ Partial Public Class Paddata
 
                 dataReader.Read()
                 dataReader.Read()
-                Dim cntrl As String = ","
                 strSearch = ""
         While Not dataReader.EOF
             dataReader.Read()
@@ -91,17 +90,17 @@ Partial Public Class Paddata
                 Exit While
             End If
             dataReader.Read()
-            Dim catclsnm As String = dataReader.ReadToFollowing("Program_Category_Class").ToString()
+            dataReader.ReadToFollowing("Program_Category_Class")
             If dataReader.IsEmptyElement Or dataReader.EOF Then
                 Exit While
             End If
 
 
             ' dataReader is declared As Object, so its members are bound at run time. This needs
-            ' Option Strict Off, and the lowercase member name resolves anyway.
-            Dim catclssnb As Object = dataReader.Readelementstring("Program_Category_Class").ToString
-            If catclssnb <> "" Then
-                strSearch = catclssnb.ToString
+            ' Option Strict Off.
+            Dim category As String = dataReader.ReadElementString("Program_Category_Class")
+            If category <> "" Then
+                strSearch = category
             End If
         End While
 
@@ -120,21 +119,19 @@ Partial Public Class Paddata
     End Sub
 
    Public Sub filloperckbox()
-                Dim termlst As String
-                Dim catclsnb As String
-                Dim i, dex As Integer
-                catclsnb = ""
-                termlst = ""
+                Dim firstos As String
+                Dim i, firstlength As Integer
+                firstos = ""
                 ' The text is searched with a comma added, so a single system without one is
                 ' taken whole. For example, "Win7,Win8" gives position 5 and a length of 4, so
                 ' "Win7" is taken. Only that first system is checked.
-                dex = InStr(1, Me.currntoprsystms.Text.ToString & ",", ",", CompareMethod.Binary) - 1
-                termlst = Strings.Left(Me.currntoprsystms.Text.ToString, dex)
+                firstlength = InStr(1, Me.currntoprsystms.Text & ",", ",", CompareMethod.Binary) - 1
+                firstos = Strings.Left(Me.currntoprsystms.Text, firstlength)
         For i = 0 To Me.opersyschks.Items.Count - 1
 
 
             ' Matching is exact and case-sensitive, and boxes already checked stay checked.
-            If Me.opersyschks.Items(i).ToString = termlst Then
+            If Me.opersyschks.Items(i).ToString = firstos Then
                 Me.opersyschks.SetItemChecked(i, True)
             End If
         Next
@@ -156,13 +153,13 @@ Partial Public Class Paddata
                 Exit Sub
             End If
             dataReader.Read()
-            Dim nameset As String = dataReader.ReadToFollowing("Program_Change_Info").ToString
+            dataReader.ReadToFollowing("Program_Change_Info")
             If dataReader.IsEmptyElement Then
                 Exit Sub
             End If
-            Dim rcntchnges = Net.WebUtility.HtmlDecode(dataReader.ReadInnerXml)
-            If rcntchnges.ToString <> "" And rcntchnges.ToString <> "True".ToString Then
-                recentchanges.Text = rcntchnges.ToString
+            Dim value = Net.WebUtility.HtmlDecode(dataReader.ReadInnerXml)
+            If value <> "" And value <> "True" Then
+                recentchanges.Text = value
             End If
         End While
         End Using
@@ -374,34 +371,31 @@ Partial Public Class Paddata
 
     'Get fourth recent used
     Public Sub getfourthrecent()
-        Dim stringtwobuy As String = ""
-        Dim stringtwobuyone As String
+        Dim recentname As String
         Dim subkey As Object
         subkey = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Ixravo Pad File Creator\\Recent Files\\", False)
         If subkey Is Nothing Then
         Else
 
-            stringtwobuyone = ""
-
             subkey.Close()
             subkey = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Ixravo Pad File Creator\\Recent Files\\", False)
             ' A missing value comes back as the default 0, that is "0". Both "0" and "" count as
             ' no entry and leave the menu item as it was.
-            stringtwobuyone = subkey.GetValue("File Four", 0).ToString
+            recentname = subkey.GetValue("File Four", 0).ToString
             subkey.Close()
 
 
-            If stringtwobuyone = "0" Then
+            If recentname = "0" Then
 
                 Exit Sub
 
-            ElseIf stringtwobuyone = "" Then
+            ElseIf recentname = "" Then
 
                 Exit Sub
 
             End If
 
-            Xmlfile4ToolStripMenuItem.Text = stringtwobuyone.ToString
+            Xmlfile4ToolStripMenuItem.Text = recentname
             Xmlfile4ToolStripMenuItem.Visible = True
             Xmlfile4ToolStripMenuItem.Enabled = True
         End If
@@ -409,34 +403,31 @@ Partial Public Class Paddata
 
     'Get third recent used
     Public Sub getthirdrecent()
-        Dim stringtwobuy As String = ""
-        Dim stringtwobuyone As String
+        Dim recentname As String
         Dim subkey As Object
         subkey = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Ixravo Pad File Creator\\Recent Files\\", False)
         If subkey Is Nothing Then
         Else
 
-            stringtwobuyone = ""
-
             subkey.Close()
             subkey = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Ixravo Pad File Creator\\Recent Files\\", False)
 
-            stringtwobuyone = subkey.GetValue("File Three", 0).ToString
+            recentname = subkey.GetValue("File Three", 0).ToString
             subkey.Close()
 
 
-            If stringtwobuyone = "0" Then
+            If recentname = "0" Then
 
                 Exit Sub
 
-            ElseIf stringtwobuyone = "" Then
+            ElseIf recentname = "" Then
 
                 Exit Sub
 
             End If
 
 
-            Me.Xmlfile3ToolStripMenuItem.Text = stringtwobuyone.ToString
+            Me.Xmlfile3ToolStripMenuItem.Text = recentname
             Me.Xmlfile3ToolStripMenuItem.Visible = True
             Me.Xmlfile3ToolStripMenuItem.Enabled = True
         End If
@@ -444,33 +435,30 @@ Partial Public Class Paddata
 
     'Get second recent used
     Public Sub getsecondrecent()
-        Dim stringtwobuy As String = ""
-        Dim stringtwobuyone As String
+        Dim recentname As String
         Dim subkey As Object
         subkey = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Ixravo Pad File Creator\\Recent Files\\", False)
         If subkey Is Nothing Then
         Else
 
-            stringtwobuyone = ""
-
             subkey.Close()
             subkey = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Ixravo Pad File Creator\\Recent Files\\", False)
 
-            stringtwobuyone = subkey.GetValue("File Two", 0).ToString
+            recentname = subkey.GetValue("File Two", 0).ToString
             subkey.Close()
 
 
-            If stringtwobuyone = "0" Then
+            If recentname = "0" Then
 
                 Exit Sub
 
-            ElseIf stringtwobuyone = "" Then
+            ElseIf recentname = "" Then
 
                 Exit Sub
 
             End If
 
-            Xmlfile2ToolStripMenuItem.Text = stringtwobuyone.ToString
+            Xmlfile2ToolStripMenuItem.Text = recentname
             Xmlfile2ToolStripMenuItem.Visible = True
             Xmlfile2ToolStripMenuItem.Enabled = True
         End If
@@ -478,34 +466,31 @@ Partial Public Class Paddata
 
     'Get most recent used
     Public Sub getfirstrecent()
-        Dim stringtwobuy As String = ""
-        Dim stringtwobuyone As String
+        Dim recentname As String
         Dim subkey As Object
         subkey = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Ixravo Pad File Creator\\Recent Files\\", False)
         If subkey Is Nothing Then
         Else
 
-            stringtwobuyone = ""
-
             subkey.Close()
             subkey = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Ixravo Pad File Creator\\Recent Files\\", False)
 
-            stringtwobuyone = subkey.GetValue("File One", 0).ToString
+            recentname = subkey.GetValue("File One", 0).ToString
             subkey.Close()
 
 
-            If stringtwobuyone = "0" Then
+            If recentname = "0" Then
 
                 Exit Sub
 
-            ElseIf stringtwobuyone = "" Then
+            ElseIf recentname = "" Then
 
                 Exit Sub
 
             End If
 
 
-            Xmlfile1ToolStripMenuItem.Text = stringtwobuyone.ToString
+            Xmlfile1ToolStripMenuItem.Text = recentname
             Xmlfile1ToolStripMenuItem.Visible = True
             Xmlfile1ToolStripMenuItem.Enabled = True
             ' A stored first entry means the list is not empty, so Clear List is shown.
