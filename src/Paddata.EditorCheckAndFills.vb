@@ -4,17 +4,14 @@ Imports System.Xml
 Partial Public Class Paddata
     Inherits System.Windows.Forms.Form
 
-    Private r As System.Windows.Forms.TextBox
-    Private t As System.Windows.Forms.TextBox
-
     ''' <summary>
     ''' Checks whether the editor tag names the publisher's own tool. The only visible result is
     ''' haltCheckBox: it is checked only when the user answers No.
     ''' </summary>
     Public Sub testmaker()
-        Dim ter As Boolean
-        Using ans As Object = New XmlTextReader(padtitle.Text)
-        With ans
+        Dim ourfile As Boolean
+        Using reader As Object = New XmlTextReader(padtitle.Text)
+        With reader
             .WhitespaceHandling = WhitespaceHandling.None
             ' With no resolver, the reader does not fetch external DTDs or entities named in the
             ' loaded file.
@@ -25,26 +22,26 @@ Partial Public Class Paddata
             .Read()
         End With
 
-        Do While Not ans.EOF
-            ans.Read()
-            If Not ans.IsStartElement Then
+        Do While Not reader.EOF
+            reader.Read()
+            If Not reader.IsStartElement Then
                 Exit Do
             End If
-            ans.Read()
+            reader.Read()
             ' The Boolean result is thrown away. If the tag is missing, the reader ends at EOF and
             ' ReadInnerXml returns an empty string, so the marker test fails and the prompt is
             ' shown.
-            ans.ReadToFollowing("MAIN_Pad_EDITOR").ToString()
-            Dim trace = ans.ReadInnerXml()
+            reader.ReadToFollowing("MAIN_Pad_EDITOR")
+            Dim editor = reader.ReadInnerXml()
             ' This is a case-sensitive substring match on the whole inner XML of the editor
             ' element.
-            Dim madehere As Boolean = trace.ToString.Contains("Ixravo")
-            If madehere.ToString = True Then
-                ter = True
+            Dim madehere As Boolean = editor.Contains("Ixravo")
+            If madehere Then
+                ourfile = True
             End If
             ' On a mismatch the method returns after one prompt. A Yes answer leaves haltCheckBox
             ' as it was.
-            If ter = False Then
+            If ourfile = False Then
                 Err.Clear()
                 Dim Msg, Style, Title, Response1
                 Msg = "This xml file wasn't created by Ixravo Software" & vbCr & " and may not load properly if you choose to continue." & vbCr & "Would you like to continue to try to load this xml file?"
@@ -59,7 +56,7 @@ Partial Public Class Paddata
             End If
         Loop
 
-        ans.Close()
+        reader.Close()
         End Using
     End Sub
 
@@ -173,7 +170,6 @@ Partial Public Class Paddata
         Call fillpadxml()
         Call filleula()
 
-        Dim idea As Integer
         Dim fone As Integer
         Dim strname As String
         Dim newtext As String
@@ -181,20 +177,14 @@ Partial Public Class Paddata
         Dim grab As String
         Using myreader As StreamReader = New StreamReader(padtitle.Text.ToString())
         Dim mysline As String = ""
-        Dim others As String
         Dim allrate As Integer
-        Dim kyword As String
         Dim rightex As Integer
         Dim stickin As String
 
         ' The affiliate fields are read only when afillitCheckBox is checked.
         If afillitCheckBox.CheckState = CheckState.Unchecked Then Exit Sub
-        grab = ""
         allrate = 0
         rightex = 0
-        idea = 0
-        others = ""
-        kyword = ""
         grab = "Page>"
         gun = 0
         ' Scans for the first line whose last five characters are "Page>", reading at most 296
