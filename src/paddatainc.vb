@@ -6,9 +6,6 @@ Imports Microsoft.Win32
 Partial Public Class Paddata
     Inherits System.Windows.Forms.Form
 
-    Private at As System.Windows.Forms.TextBox
-    Private be As System.Windows.Forms.TextBox
-
     Public Sub checkforuser()
         Dim localregname As String = ""
         Dim regResult As String
@@ -80,11 +77,11 @@ handler:
 
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
 
-        Dim ex As Object = "Are you sure you want to exit?"
+        Dim question As Object = "Are you sure you want to exit?"
         Dim answer, style As Object
-        Dim tl As Object = "Exit program?"
+        Dim title As Object = "Exit program?"
         style = MsgBoxStyle.YesNo
-        answer = MsgBox(ex, style, tl)
+        answer = MsgBox(question, style, title)
         Select Case answer
             Case MsgBoxResult.Yes
                 End
@@ -175,24 +172,21 @@ handler:
         getlastfolder()
     End Sub
     Public Sub getlastfolder()
-        Dim firstrecent As String = ""
-        Dim getfirstrecent As String
+        Dim folder As String = ""
+        Dim firstlink As String
         Dim testsubKey As Object = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Ixravo Pad File Creator\\Recent Files\\", False)
-        Dim frstl As Integer
         If testsubKey Is Nothing Then
             Return
         Else
-            getfirstrecent = ""
             testsubKey.Close()
             testsubKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Ixravo Pad File Creator\\Recent Files\\", False)
-            getfirstrecent = testsubKey.GetValue("First Link", 0).ToString()
+            firstlink = testsubKey.GetValue("First Link", 0).ToString()
             testsubKey.Close()
-            frstl = Len(getfirstrecent.ToString)
-            Dim Instringrev As Integer = InStrRev(getfirstrecent, "\")
-            firstrecent = Strings.Left(getfirstrecent, Instringrev)
-            If firstrecent = "" Then
+            Dim Instringrev As Integer = InStrRev(firstlink, "\")
+            folder = Strings.Left(firstlink, Instringrev)
+            If folder = "" Then
             Else
-                lstfoldrTextBox.Text = firstrecent.ToString
+                lstfoldrTextBox.Text = folder
             End If
         End If
     End Sub
@@ -273,41 +267,34 @@ handler:
 
         Else
 
-            Dim gamservr As String = ""
-            Dim pageeplc As Integer = 0
-            Dim countpages As Integer = 0
-            Dim reversee As String = ""
-            Dim grabvendrdome As String
-            Dim grabvendorname As String
-            Dim gamelngth As Integer = 0
-            Dim pageloop As Integer
-            Dim charlngth As Integer
-            Dim firstsrvver As Integer
-            Dim secndsrvver1 As Integer
-            Dim ctgaffname As String
-            Dim strtrevrse As String
-            Dim newlne As Integer
+            Dim pageend As String = ""
+            Dim taillength As Integer = 0
+            Dim tail As String = ""
+            Dim namepart As String
+            Dim underscore As Integer
+            Dim namelength As Integer
+            Dim affiliatename As String
+            Dim reversed As String
+            Dim linecount As Integer
 
-            gamservr = "Page>"
-            newlne = 0
-            Do Until Microsoft.VisualBasic.Strings.Right(line, 5).ToString = gamservr.ToString Or newlne = 296
+            pageend = "Page>"
+            linecount = 0
+            Do Until Microsoft.VisualBasic.Strings.Right(line, 5).ToString = pageend Or linecount = 296
                 line = sr.ReadLine()
-                newlne += 1
-                If newlne >= 296 Then GoTo closereader
+                linecount += 1
+                If linecount >= 296 Then GoTo closereader
             Loop
 
-            strtrevrse = StrReverse(line.ToString)
-            pageeplc = InStr(14, strtrevrse, "_") - 1
+            reversed = StrReverse(line)
+            taillength = InStr(14, reversed, "_") - 1
             ' With no "_" from the 14th character from the end on, the line names no affiliate.
-            If pageeplc < 0 Then GoTo closereader
-            gamelngth = Len(line.ToString)
-            charlngth = gamelngth - 16
-            reversee = Microsoft.VisualBasic.Strings.Right(line.ToString, pageeplc)
-            pageloop = InStr(1, reversee, "_")
-            grabvendrdome = Microsoft.VisualBasic.Left(reversee.ToString, pageloop)
-            firstsrvver = InStr(4, grabvendrdome, "_") - 1
-            ctgaffname = Microsoft.VisualBasic.Left(grabvendrdome.ToString, firstsrvver)
-            theaffbox.Text = ctgaffname.ToString
+            If taillength < 0 Then GoTo closereader
+            tail = Microsoft.VisualBasic.Strings.Right(line, taillength)
+            underscore = InStr(1, tail, "_")
+            namepart = Microsoft.VisualBasic.Left(tail, underscore)
+            namelength = InStr(4, namepart, "_") - 1
+            affiliatename = Microsoft.VisualBasic.Left(namepart, namelength)
+            theaffbox.Text = affiliatename
             pickaffcategory()
             fillaffordpage()
             fillvendrid()
@@ -329,7 +316,6 @@ closereader:
     End Sub
 
     Private Sub Xmlfile1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Xmlfile1ToolStripMenuItem.Click
-        Dim linok As String = ""
         Dim firstrecent As String
         Dim subKey As Object = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Ixravo Pad File Creator\\Recent Files\\", False)
         If subKey Is Nothing Then
@@ -352,7 +338,6 @@ closereader:
     End Sub
 
     Private Sub Xmlfile2ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Xmlfile2ToolStripMenuItem.Click
-        Dim linok As String = ""
         Dim secondrecent As String
         Dim subKeye As Object = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Ixravo Pad File Creator\\Recent Files\\", False)
         If subKeye Is Nothing Then
@@ -375,7 +360,6 @@ closereader:
     End Sub
 
     Private Sub Xmlfile3ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Xmlfile3ToolStripMenuItem.Click
-        Dim linok As String = ""
         Dim thirdrecent As String
         Dim testsubKey As Object = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Ixravo Pad File Creator\\Recent Files\\", False)
         If testsubKey Is Nothing Then
@@ -398,7 +382,6 @@ closereader:
     End Sub
 
     Private Sub Xmlfile4ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Xmlfile4ToolStripMenuItem.Click
-        Dim linok As String = ""
         Dim fourthrecent As String
         Dim subKeye As Object = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Ixravo Pad File Creator\\Recent Files\\", False)
         If subKeye Is Nothing Then
@@ -465,15 +448,15 @@ closereader:
     End Sub
 
     Private Sub languge_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles languge.SelectedIndexChanged
-        Dim ikl, index, chckcnt As Integer
-        chckcnt = 0
+        Dim checkedindex, index, checkedcount As Integer
+        checkedcount = 0
 
         For Each index In New ArrayList(Me.languge.CheckedIndices)
-            chckcnt += 1
-            If chckcnt > 1 Then
-                MsgBox(chckcnt.ToString & " languages selected!" & Chr(13) & "Only one language can be checked!" & Chr(13) & "Please select only one language!", MsgBoxStyle.Exclamation)
-                For Each ikl In New ArrayList(Me.languge.CheckedIndices)
-                    languge.SetItemChecked(ikl, False)
+            checkedcount += 1
+            If checkedcount > 1 Then
+                MsgBox(checkedcount.ToString & " languages selected!" & vbCr & "Only one language can be checked!" & vbCr & "Please select only one language!", MsgBoxStyle.Exclamation)
+                For Each checkedindex In New ArrayList(Me.languge.CheckedIndices)
+                    languge.SetItemChecked(checkedindex, False)
                 Next
             End If
         Next index
