@@ -109,10 +109,9 @@ Partial Public Class Paddata
 
         ' get file size in bytes
         Dim filesizeK As Long
-        Dim FileSizeConv As String = sizeinKbsbox.Text.ToString
         ' The earlier check makes the text a number. CLng rounds fractions to the nearest even
         ' whole number, so "12.5" becomes 12.
-        filesizeK = CLng(FileSizeConv)
+        filesizeK = CLng(sizeinKbsbox.Text)
         ' Long holds sizes of gigabytes and more. For example, 1500 K gives 1536000 bytes.
         Dim filesizebytes As Long = filesizeK * 1024
         Dim strbytes As String = filesizebytes
@@ -124,21 +123,11 @@ Partial Public Class Paddata
         ' "1.46484375", the point is at position 2, so Left keeps 4 characters and gives "1.46".
         ' A whole number such as 102400 K ("100") is searched with a point added, so it is kept
         ' whole.
-        Dim filesize As Integer = InStr(strmb & ".", ".")
-        filesize = filesize + 2
-        strmb = Strings.Left(strmb, filesize)
+        Dim mblength As Integer = InStr(strmb & ".", ".")
+        mblength = mblength + 2
+        strmb = Strings.Left(strmb, mblength)
 
         Dim XMLDOC As New System.Xml.XmlDocument()
-
-        ' extract the category name
-        Dim affil As String = Catclassbox.Text.ToString
-        ' Takes the text after the last colon. For "Utilities::Backup", the reversed text
-        ' "pukcaB::seitilitU" has its first colon at 7, so Right(…, 6) gives "Backup". A typed
-        ' category without a colon is searched with one added, so it is taken whole.
-        Dim aFilcategory As String = StrReverse(affil).ToString
-        Dim location As Integer = InStr(1, aFilcategory & ":", ":")
-        location = location - 1
-        Dim catExtracted As String = Strings.Right(affil.ToString, location)
 
         ' first line
         Dim newDec As System.Xml.XmlDeclaration = XMLDOC.CreateXmlDeclaration("1.0", "UTF-8", "")
@@ -374,25 +363,25 @@ Partial Public Class Paddata
                 Exit For
             End If
         Next
-        Dim select1 As System.Xml.XmlElement = XMLDOC.CreateElement("Program_Language")
-        program.AppendChild(select1)
-        select1.InnerText = lang.ToString
+        Dim proglanguage As System.Xml.XmlElement = XMLDOC.CreateElement("Program_Language")
+        program.AppendChild(proglanguage)
+        proglanguage.InnerText = lang
 
         ' add recent changes
-        Dim selece As System.Xml.XmlElement = XMLDOC.CreateElement("Program_Change_Info")
-        program.AppendChild(selece)
-        selece.InnerText = recentchanges.Text.ToString
+        Dim changeinfo As System.Xml.XmlElement = XMLDOC.CreateElement("Program_Change_Info")
+        program.AppendChild(changeinfo)
+        changeinfo.InnerText = recentchanges.Text
 
         ' add category
-        Dim select2 As System.Xml.XmlElement = XMLDOC.CreateElement("Program_Category_Class")
-        program.AppendChild(select2)
+        Dim categoryclass As System.Xml.XmlElement = XMLDOC.CreateElement("Program_Category_Class")
+        program.AppendChild(categoryclass)
         ' The full category text is written here, including everything before the colon.
-        select2.InnerText = Catclassbox.Text.ToString
+        categoryclass.InnerText = Catclassbox.Text
 
         ' add system requirements
-        Dim selec4q55 As System.Xml.XmlElement = XMLDOC.CreateElement("Program_System_Requirements")
-        program.AppendChild(selec4q55)
-        selec4q55.InnerText = sysrequirements.Text.ToString
+        Dim sysreqs As System.Xml.XmlElement = XMLDOC.CreateElement("Program_System_Requirements")
+        program.AppendChild(sysreqs)
+        sysreqs.InnerText = sysrequirements.Text
 
         ' add file info head
         Dim feile As System.Xml.XmlElement = XMLDOC.CreateElement("File_Info")
@@ -545,9 +534,9 @@ Partial Public Class Paddata
         distributionpermissions.InnerText = distperm.Text.ToString
 
         ' add end user Licentce agrrement
-        Dim eulaaagrrrrement As System.Xml.XmlElement = XMLDOC.CreateElement("EULA")
-        peremissions.AppendChild(eulaaagrrrrement)
-        eulaaagrrrrement.InnerText = eulaagree.Text.ToString
+        Dim eula As System.Xml.XmlElement = XMLDOC.CreateElement("EULA")
+        peremissions.AppendChild(eula)
+        eula.InnerText = eulaagree.Text
 
 
         ' add affiliates
@@ -572,38 +561,38 @@ Partial Public Class Paddata
         affiversion.InnerText = "1.4"
 
         ' Affiliate Url
-        Dim affumaielImg As System.Xml.XmlElement = XMLDOC.CreateElement("Affiliates_URL")
-        affi.AppendChild(affumaielImg)
-        affumaielImg.InnerText = "http://www.ixravosoftware.example"
+        Dim affiurl As System.Xml.XmlElement = XMLDOC.CreateElement("Affiliates_URL")
+        affi.AppendChild(affiurl)
+        affiurl.InnerText = "http://www.ixravosoftware.example"
 
         Dim affilorder As System.Xml.XmlElement
         affilorder = Nothing
-        Dim aFilliateCategory As String = AffilcomboBox.Text.ToString
+        Dim affiliatename As String = AffilcomboBox.Text
         ' The element names are built from the affiliate combo text as
         ' "Affiliates_<text>_Order_Page" and so on. When the placeholder "Affiliate" is still
         ' selected, none of the four elements are added. A value is filled in only when the
         ' affiliate box is checked and the field is not empty. Otherwise the element stays empty.
-        If aFilliateCategory <> "Affiliate" Then affilorder = XMLDOC.CreateElement("Affiliates_" & aFilliateCategory.ToString & "_Order_Page")
-        If aFilliateCategory <> "Affiliate" Then affi.AppendChild(affilorder)
-        If aFilliateCategory <> "Affiliate" And afillitCheckBox.CheckState = CheckState.Checked And afillorderBox.Text <> "" Then affilorder.InnerText = afillorderBox.Text.ToString
+        If affiliatename <> "Affiliate" Then affilorder = XMLDOC.CreateElement("Affiliates_" & affiliatename & "_Order_Page")
+        If affiliatename <> "Affiliate" Then affi.AppendChild(affilorder)
+        If affiliatename <> "Affiliate" And afillitCheckBox.CheckState = CheckState.Checked And afillorderBox.Text <> "" Then affilorder.InnerText = afillorderBox.Text
 
-        Dim affilorderid As System.Xml.XmlElement
-        affilorderid = Nothing
-        If aFilliateCategory <> "Affiliate" Then affilorderid = XMLDOC.CreateElement("Affiliates_" & aFilliateCategory.ToString & "_Vendor_ID")
-        If aFilliateCategory <> "Affiliate" Then affi.AppendChild(affilorderid)
-        If aFilliateCategory <> "Affiliate" And afillitCheckBox.CheckState = CheckState.Checked And vendorIDbox.Text <> "" Then affilorderid.InnerText = vendorIDbox.Text.ToString
+        Dim affilvendorid As System.Xml.XmlElement
+        affilvendorid = Nothing
+        If affiliatename <> "Affiliate" Then affilvendorid = XMLDOC.CreateElement("Affiliates_" & affiliatename & "_Vendor_ID")
+        If affiliatename <> "Affiliate" Then affi.AppendChild(affilvendorid)
+        If affiliatename <> "Affiliate" And afillitCheckBox.CheckState = CheckState.Checked And vendorIDbox.Text <> "" Then affilvendorid.InnerText = vendorIDbox.Text
 
         Dim affilproid As System.Xml.XmlElement
         affilproid = Nothing
-        If aFilliateCategory <> "Affiliate" Then affilproid = XMLDOC.CreateElement("Affiliates_" & aFilliateCategory.ToString & "_Product_ID")
-        If aFilliateCategory <> "Affiliate" Then affi.AppendChild(affilproid)
-        If aFilliateCategory <> "Affiliate" And afillitCheckBox.CheckState = CheckState.Checked And prodIDbox.Text <> "" Then affilproid.InnerText = prodIDbox.Text.ToString
+        If affiliatename <> "Affiliate" Then affilproid = XMLDOC.CreateElement("Affiliates_" & affiliatename & "_Product_ID")
+        If affiliatename <> "Affiliate" Then affi.AppendChild(affilproid)
+        If affiliatename <> "Affiliate" And afillitCheckBox.CheckState = CheckState.Checked And prodIDbox.Text <> "" Then affilproid.InnerText = prodIDbox.Text
 
         Dim affilcom As System.Xml.XmlElement
         affilcom = Nothing
-        If aFilliateCategory <> "Affiliate" Then affilcom = XMLDOC.CreateElement("Affiliates_" & aFilliateCategory.ToString & "_Maximum_Commission_Rate")
-        If aFilliateCategory <> "Affiliate" Then affi.AppendChild(affilcom)
-        If aFilliateCategory <> "Affiliate" And afillitCheckBox.CheckState = CheckState.Checked And comisnRateBox.Text <> "" Then affilcom.InnerText = comisnRateBox.Text.ToString
+        If affiliatename <> "Affiliate" Then affilcom = XMLDOC.CreateElement("Affiliates_" & affiliatename & "_Maximum_Commission_Rate")
+        If affiliatename <> "Affiliate" Then affi.AppendChild(affilcom)
+        If affiliatename <> "Affiliate" And afillitCheckBox.CheckState = CheckState.Checked And comisnRateBox.Text <> "" Then affilcom.InnerText = comisnRateBox.Text
 
         ' add Pad Intro
         Dim aspinf As System.Xml.XmlElement = XMLDOC.CreateElement("Pad")
@@ -637,8 +626,7 @@ Partial Public Class Paddata
         If aspnum.Text <> "" And aspmemberCheckBox.CheckState = CheckState.Checked Then aspnumb.InnerText = aspnum.Text.ToString
 
         ' get XMl file from xmlstring
-        Dim padxml As String = padxmlfile.Text.ToString
-        padxml = StrReverse(padxmlfile.Text.ToString)
+        Dim padxml As String = StrReverse(padxmlfile.Text)
 
         ' The file name is the text after the last "/", or the whole text when it has none.
         Dim locatexml As Integer = InStr(padxml & "/", "/") - 1
@@ -652,9 +640,8 @@ Partial Public Class Paddata
         If lstfoldrTextBox.Text <> "" Then FilesaveDialog.InitialDirectory = lstfoldrTextBox.Text.ToString
         ' Nothing is written when the dialog is cancelled.
         If FilesaveDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Dim outname As Object = FilesaveDialog.FileName.ToString
             ' The chosen path is shown in thexmlbox before the file is saved.
-            thexmlbox.Text = outname.ToString
+            thexmlbox.Text = FilesaveDialog.FileName
             FilesaveDialog.Dispose()
             Threading.Thread.Sleep(1000)
             XMLDOC.Save(FilesaveDialog.FileName.ToString)
