@@ -170,48 +170,48 @@ Partial Public Class Paddata
         Call fillpadxml()
         Call filleula()
 
-        Dim fone As Integer
+        Dim underscore As Integer
         Dim strname As String
         Dim newtext As String
         Dim gun As Integer
-        Dim grab As String
+        Dim pageend As String
         Using myreader As StreamReader = New StreamReader(padtitle.Text.ToString())
-        Dim mysline As String = ""
-        Dim allrate As Integer
-        Dim rightex As Integer
-        Dim stickin As String
+        Dim line As String = ""
+        Dim linelength As Integer
+        Dim restlength As Integer
+        Dim affiliatename As String
 
         ' The affiliate fields are read only when afillitCheckBox is checked.
         If afillitCheckBox.CheckState = CheckState.Unchecked Then Exit Sub
-        allrate = 0
-        rightex = 0
-        grab = "Page>"
+        linelength = 0
+        restlength = 0
+        pageend = "Page>"
         gun = 0
         ' Scans for the first line whose last five characters are "Page>", reading at most 296
         ' lines.
-        Do Until Microsoft.VisualBasic.Right(mysline, 5).ToString = grab.ToString Or gun = 296
-            mysline = myreader.ReadLine()
+        Do Until Microsoft.VisualBasic.Right(line, 5).ToString = pageend Or gun = 296
+            line = myreader.ReadLine()
             gun = gun + 1
             ' Reaching 296 lines jumps to finised, which skips every affiliate fill below.
             If gun >= 296 Then GoTo finised
         Loop
-        ' Example: for a 40-character line, rightex is 26, so newtext is the line without its
+        ' Example: for a 40-character line, restlength is 26, so newtext is the line without its
         ' first 14 characters.
-        allrate = Len(mysline.ToString())
-        rightex = allrate - 14
-        newtext = Microsoft.VisualBasic.Right(mysline.ToString, rightex)
+        linelength = Len(line)
+        restlength = linelength - 14
+        newtext = Microsoft.VisualBasic.Right(line, restlength)
         ' Finds the first "_" at or after character 12 of newtext, for example at position 15.
         ' strname is then the first 15 characters, including that underscore.
         ' Without such an underscore the line holds no affiliate name, and the affiliate fills
         ' are skipped.
-        fone = InStr(12, newtext, "_")
-        If fone = 0 Then GoTo finised
-        strname = Microsoft.VisualBasic.Left(newtext.ToString, fone)
+        underscore = InStr(12, newtext, "_")
+        If underscore = 0 Then GoTo finised
+        strname = Microsoft.VisualBasic.Left(newtext, underscore)
         ' This is the first underscore anywhere in strname, which may come before position 12. If
-        ' it is at 6, stickin is the first 5 characters.
+        ' it is at 6, affiliatename is the first 5 characters.
         gun = InStr(1, strname, "_") - 1
-        stickin = Microsoft.VisualBasic.Left(strname.ToString, gun)
-        theaffbox.Text = stickin.ToString
+        affiliatename = Microsoft.VisualBasic.Left(strname, gun)
+        theaffbox.Text = affiliatename
 
         ' These run only after a matching line was found.
         Call pickaffcategory()
